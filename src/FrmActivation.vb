@@ -101,6 +101,13 @@ Public Class FrmActivation
             isMouseDown = False
         End If
     End Sub
+
+    Private Sub Form_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            isMouseDown = True
+            mouseOffset = New Point(-e.X, -e.Y)
+        End If
+    End Sub
     Private Sub BtnMinimaze_Click(sender As System.Object, e As System.EventArgs) Handles BtnMinimaze.Click
         Me.WindowState = FormWindowState.Minimized
     End Sub

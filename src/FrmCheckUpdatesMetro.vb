@@ -183,6 +183,13 @@ Partial Class FrmCheckUpdatesMetro
         End If
     End Sub
 
+    Private Sub Form_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            isMouseDown = True
+            mouseOffset = New Point(-e.X, -e.Y)
+        End If
+    End Sub
+
     Private Sub Form_MouseMove(sender As Object, e As MouseEventArgs) Handles PnlHead.MouseMove, LblTitle.MouseMove, PicIcon.MouseMove
         If Me.isMouseDown Then
             Dim mousePos As Point = MousePosition

@@ -50,7 +50,7 @@ Partial Class FrmDownloaderMetro
         Me.txtFilesToDownload.ReadOnly = True
         Me.txtFilesToDownload.Size = New System.Drawing.Size(50, 45)
         Me.txtFilesToDownload.TabIndex = 18
-        Me.txtFilesToDownload.Text = "http://203.0.113.10/Update%204%20Liasse/UPDATE-LIASSE.rar"
+        Me.txtFilesToDownload.Text = My.MySettings.Default.str_link_update
         Me.txtFilesToDownload.Visible = False
         '
         'TmrCount

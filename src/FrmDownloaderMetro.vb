@@ -246,6 +246,13 @@ Public Class FrmDownloaderMetro
         If e.Button = Windows.Forms.MouseButtons.Left Then isMouseDown = False
     End Sub
 
+    Private Sub Form_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            isMouseDown = True
+            mouseOffset = New Point(-e.X, -e.Y)
+        End If
+    End Sub
+
 
     Private Sub BtnExit_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnExit.Click
         Me.Close()

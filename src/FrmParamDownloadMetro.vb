@@ -55,5 +55,12 @@ Public Class FrmParamDownloadMetro
         End If
     End Sub
 
+    Private Sub Form_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles PnlHead.MouseDown, LblTitle.MouseDown, PicIcon.MouseDown
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            isMouseDown = True
+            mouseOffset = New Point(-e.X, -e.Y)
+        End If
+    End Sub
+
 #End Region
 End Class

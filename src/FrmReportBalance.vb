@@ -243,6 +243,13 @@ Public Class FrmReportBalance
             Me.isMouseDown = False
         End If
     End Sub
+
+    Private Sub Form_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            isMouseDown = True
+            mouseOffset = New Point(-e.X, -e.Y)
+        End If
+    End Sub
     Private Sub PnlHead_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PnlHead.DoubleClick, LblTitle.DoubleClick, PicIcon.DoubleClick
         ' The arguments are unused, so Nothing is passed. Double-clicking the header toggles
         ' maximize the same way the button does.

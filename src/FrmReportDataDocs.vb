@@ -319,6 +319,13 @@ Partial Public Class FrmReportDataDocs
             isMouseDown = False
         End If
     End Sub
+
+    Private Sub Form_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            isMouseDown = True
+            mouseOffset = New Point(-e.X, -e.Y)
+        End If
+    End Sub
     Private Sub PnlHead_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
         PnlHead.DoubleClick, LblTitle.DoubleClick, PicIcon.DoubleClick
 

@@ -332,6 +332,13 @@ Public Class FrmReportRubCpt
             isMouseDown = False
         End If
     End Sub
+
+    Private Sub Form_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            isMouseDown = True
+            mouseOffset = New Point(-e.X, -e.Y)
+        End If
+    End Sub
     '###################################################################################################################### DoubleClick
     Private Sub PnlHead_DoubleClick(sender As Object, e As EventArgs) Handles PnlHead.DoubleClick, _
                                                                               LblTitle.DoubleClick, _

@@ -302,6 +302,13 @@ Public Class FrmReportRubriques
         End If
     End Sub
 
+    Private Sub Form_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            isMouseDown = True
+            mouseOffset = New Point(-e.X, -e.Y)
+        End If
+    End Sub
+
     Private Sub PnlHead_DoubleClick(sender As Object, e As EventArgs) Handles PnlHead.DoubleClick, PicIcon.DoubleClick, LblTitle.DoubleClick
         ' Both arguments are unused by the handler.
         BtnMaximaze_Click(Nothing, Nothing)

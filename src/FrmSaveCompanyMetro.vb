@@ -416,4 +416,11 @@ Partial Public Class FrmSaveCompany
         If e.Button = Windows.Forms.MouseButtons.Left Then isMouseDown = False
     End Sub
 
+    Private Sub Form_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            isMouseDown = True
+            mouseOffset = New Point(-e.X, -e.Y)
+        End If
+    End Sub
+
 End Class
