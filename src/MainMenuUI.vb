@@ -13,8 +13,9 @@ Public Class MainMenuUI
             Me.TblSocieteTableAdapter.Fill(Me.TaxDataSet.TblSociete)
             Me.TblExerciceTableAdapter.Fill(Me.TaxDataSet.TblExercice)
             Me.TblDocumentTableAdapter.Fill(Me.TaxDataSet.TblDocument)
-            ' The default company is kept by its label.
-            If CmbSoc.FindStringExact(My.Settings.default_company) >= 0 Then CmbSoc.SelectedIndex = CmbSoc.FindStringExact(My.Settings.default_company)
+            ' The default company is kept by its label; without it the first company is chosen.
+            CmbSoc.SelectedIndex = Math.Max(CmbSoc.FindStringExact(My.Settings.default_company), Math.Min(0, CmbSoc.Items.Count - 1))
+            CmbDoc.SelectedIndex = Math.Min(0, CmbDoc.Items.Count - 1)
             CmbSoc_SelectedIndexChanged(Nothing, Nothing)
         Catch ex As Exception
             MessageBox.Show(Me, ex.Message, My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -23,6 +24,7 @@ Public Class MainMenuUI
 
     Private Sub CmbSoc_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CmbSoc.SelectedIndexChanged
         TblExerciceBindingSource.Filter = "Cod_Soc='" & CmbSoc.SelectedValue & "'"
+        CmbEx.SelectedIndex = Math.Min(0, CmbEx.Items.Count - 1)
     End Sub
 
     ''' <summary>
