@@ -67,18 +67,35 @@ Public MustInherit Class TestBase
 End Class
 
 ''' <summary>
-''' A modal message box runs its own message loop: a WinForms timer started here answers each one
-''' that appears while the action runs, and keeps its text.
+''' A modal window runs its own message loop: a WinForms timer started here answers each one that
+''' the action opens. A message box gets the given result and its text is kept; a file dialog gets
+''' the given file, or is cancelled, and its kind is kept; any other modal form goes to the handler.
 ''' </summary>
-Public Module Dialogs
-    Public Function Answer(ByVal result As DialogResult, ByVal action As Action) As List(Of String)
+Public Module Modal
+    Public Function Run(ByVal action As Action, Optional ByVal result As DialogResult = DialogResult.OK, Optional ByVal file As String = Nothing, Optional ByVal handler As Action(Of Form) = Nothing) As List(Of String)
         Dim texts As New List(Of String)
+        Dim handled As New HashSet(Of Form)
         Using timer As New Timer With {.Interval = 50}
             AddHandler timer.Tick, Sub()
                                        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                           If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
-                                               texts.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                                           If Not f.Visible OrElse handled.Contains(f) Then Continue For
+                                           If f.GetType().Name = "MessageBoxForm" Then
+                                               handled.Add(f)
+                                               texts.Add(CStr(Field(f, "msgbox_text")))
                                                f.DialogResult = result
+                                           ElseIf f.GetType().Name = "DialogForm" Then
+                                               handled.Add(f)
+                                               Dim owner As Object = Field(f, "owner")
+                                               texts.Add(owner.GetType().Name)
+                                               If TypeOf owner Is FileDialog AndAlso file IsNot Nothing Then
+                                                   CType(Field(owner, "fileNameComboBox"), ComboBox).Text = file
+                                                   GetType(FileDialog).GetMethod("OnClickOpenSaveButton", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(owner, {Nothing, EventArgs.Empty})
+                                               Else
+                                                   f.DialogResult = DialogResult.Cancel
+                                               End If
+                                           ElseIf f.Modal AndAlso handler IsNot Nothing Then
+                                               handled.Add(f)
+                                               handler(f)
                                            End If
                                        Next
                                    End Sub
@@ -86,6 +103,14 @@ Public Module Dialogs
             action()
         End Using
         Return texts
+    End Function
+
+    Private Function Field(ByVal target As Object, ByVal name As String) As Object
+        Dim t As Type = target.GetType()
+        While t.GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance) Is Nothing
+            t = t.BaseType
+        End While
+        Return t.GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(target)
     End Function
 
     ''' <summary>
