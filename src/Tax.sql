@@ -1,6 +1,7 @@
 -- Schema of Tax.mdb, the program's database, built as an SQLite file (see stubs/OleDb.vb).
--- Dates and codes are kept as the text the forms pass.
-CREATE TABLE TblSociete (Cod_Soc TEXT PRIMARY KEY NOT NULL, Lib_Soc TEXT, Abr_Soc TEXT, Adr_Soc1 TEXT, Adr_Soc2 TEXT, Tel_Soc TEXT, Fax_Soc TEXT, Mail_Soc TEXT, Id_Soc TEXT, Type_Id TEXT, Res_Soc TEXT, Nat_Soc TEXT, Dat_Deb TEXT, Dat_Fin TEXT, Act_Soc TEXT, Resp_Soc TEXT, Com_Soc TEXT, Logo BLOB);
+-- Dates and codes are kept as the text the forms pass. A company's logo starts as a blank 1x1 PNG: Mono's
+-- WinForms binding cannot show a NULL one (FrmCompany's LOGOPictureBox).
+CREATE TABLE TblSociete (Cod_Soc TEXT PRIMARY KEY NOT NULL, Lib_Soc TEXT, Abr_Soc TEXT, Adr_Soc1 TEXT, Adr_Soc2 TEXT, Tel_Soc TEXT, Fax_Soc TEXT, Mail_Soc TEXT, Id_Soc TEXT, Type_Id TEXT, Res_Soc TEXT, Nat_Soc TEXT, Dat_Deb TEXT, Dat_Fin TEXT, Act_Soc TEXT, Resp_Soc TEXT, Com_Soc TEXT, Logo BLOB DEFAULT X'89504E470D0A1A0A0000000D49484452000000010000000108060000001F15C4890000000B4944415408D7636000020000050001E226059B0000000049454E44AE426082');
 CREATE TABLE TblExercice (Cod_Soc TEXT NOT NULL, Lib_Ex TEXT NOT NULL, Dat_Deb TEXT, Dat_Fin TEXT, Res_Ex TEXT, PRIMARY KEY (Cod_Soc, Lib_Ex));
 CREATE TABLE TblDocument (Cod_Doc TEXT PRIMARY KEY NOT NULL, Lib_Doc TEXT);
 CREATE TABLE TblRubrique (Cod_Rub TEXT PRIMARY KEY NOT NULL, Lib_Rub TEXT, Cod_Doc TEXT, Obs_Rub TEXT, Fac_Rub TEXT, Gen_Rub TEXT, Num_Int TEXT);

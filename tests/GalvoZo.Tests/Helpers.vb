@@ -95,7 +95,7 @@ Public Module Modal
                                                End If
                                            ElseIf f.Modal AndAlso handler IsNot Nothing Then
                                                handled.Add(f)
-                                               handler(f)
+                                               f.BeginInvoke(handler, f)
                                            End If
                                        Next
                                    End Sub
