@@ -35,6 +35,10 @@ Public Class FrmReportBalance
             BindingNavigatorMovePreviousItem.Enabled = False
             BindingNavigatorMoveNextItem.Enabled = False
         Else
+            BindingNavigatorMoveFirstItem.Enabled = True
+            BindingNavigatorMovePreviousItem.Enabled = True
+            BindingNavigatorMoveLastItem.Enabled = True
+            BindingNavigatorMoveNextItem.Enabled = True
             If ReportViewer1.CurrentPage = 1 Then
                 BindingNavigatorMoveFirstItem.Enabled = False
                 BindingNavigatorMovePreviousItem.Enabled = False
@@ -69,7 +73,7 @@ Public Class FrmReportBalance
         Dim DateStr = "Edité le : " & Today.ToLongDateString & " à " & TimeOfDay.ToShortTimeString
         Dim SortL As String = Nothing
         Dim str_user As String = MainMenuUI.CmbSoc.Text
-        Me.TaxDataSet.TblRubCpt.DefaultView.Sort = "Num_Cpt" & " " & "ASC"
+        Me.TaxDataSet.TblBalance.DefaultView.Sort = "Num_Cpt" & " " & "ASC"
         '  setting sorting order (ascending or descending)
         ' --------------------------------------------------Source Data -------------------------------------
         TblBalanceBindingSource.DataSource = Me.TaxDataSet.TblBalance.DefaultView

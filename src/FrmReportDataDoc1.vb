@@ -89,11 +89,12 @@ Public Class FrmReportDataDoc1
 
         ' Only rows for the selected company, the exercise in ClassCon.strEx and the document in
         ' ClassCon.strDoc reach the report, sorted by Cod_Rub.
-        TaxDataSet.V_Data.DefaultView.RowFilter = "Cod_Soc='" & MainMenuUI.CmbSoc.SelectedValue & "'" & " and Lib_Ex='" & ClassCon.strEx & "'" & " and Cod_Doc='" & ClassCon.strDoc & "'"
-        TaxDataSet.V_Data.DefaultView.Sort = "Cod_Rub" & " " & "ASC"
+        ' Bound before the filter is set: Mono's BindingSource clears the RowFilter of a view it takes.
         ' The report source "TaxDataSet_V_Data" reads this binding source, so pointing it at the
         ' filtered view rather than the table is what limits the report to those rows.
         V_DataBindingSource.DataSource = TaxDataSet.V_Data.DefaultView
+        TaxDataSet.V_Data.DefaultView.RowFilter = "Cod_Soc='" & MainMenuUI.CmbSoc.SelectedValue & "'" & " and Lib_Ex='" & ClassCon.strEx & "'" & " and Cod_Doc='" & ClassCon.strDoc & "'"
+        TaxDataSet.V_Data.DefaultView.Sort = "Cod_Rub" & " " & "ASC"
 
         Me.ReportViewer1.ShowParameterPrompts = True
         Me.ReportViewer1.ZoomMode = ZoomMode.Percent

@@ -81,13 +81,13 @@ Partial Public Class FrmReportDataDocs
 
         ' All V_Data rows are loaded and then narrowed in memory by company code, Lib_Ex and
         ' Cod_Doc. Rows are ordered by Cod_Rub.
-        Me.TaxDataSet.V_Data.DefaultView.RowFilter = "Cod_Soc='" & MainMenuUI.CmbSoc.SelectedValue & "' and Lib_Ex='" & ClassCon.strEx & "'" & " and Cod_Doc='" & ClassCon.strDoc & "'"
-        Me.TaxDataSet.V_Data.DefaultView.Sort = "Cod_Rub" & " " & "ASC"
-
+        ' Bound before the filter is set: Mono's BindingSource clears the RowFilter of a view it takes.
         ' The designer bound this source to the whole V_Data table. Pointing it at the filtered,
         ' sorted view means the TaxDataSet_V_Data report source sees only the selected company,
         ' year and document.
         Me.V_DataBindingSource.DataSource = Me.TaxDataSet.V_Data.DefaultView
+        Me.TaxDataSet.V_Data.DefaultView.RowFilter = "Cod_Soc='" & MainMenuUI.CmbSoc.SelectedValue & "' and Lib_Ex='" & ClassCon.strEx & "'" & " and Cod_Doc='" & ClassCon.strDoc & "'"
+        Me.TaxDataSet.V_Data.DefaultView.Sort = "Cod_Rub" & " " & "ASC"
 
         ReportViewer1.ShowParameterPrompts = True
         ReportViewer1.ZoomMode = ZoomMode.Percent

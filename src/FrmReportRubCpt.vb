@@ -93,6 +93,8 @@ Public Class FrmReportRubCpt
         Dim str_Usr As String = MainMenuUI.CmbSoc.Text
         '*****************************************************************************************************************************
 
+        ' Bound before the filter is set: Mono's BindingSource clears the RowFilter of a view it takes.
+        TblRubCptBindingSource.DataSource = Me.TaxDataSet.TblRubCpt.DefaultView
         If FrmRubCpt.MetroCheckBox1.Checked = False Then
             ' Filters only when MetroCheckBox1 is unchecked. It keeps headings whose code starts
             ' with the chosen document value, so a value "A" keeps "A1" and "A20".
@@ -103,7 +105,6 @@ Public Class FrmReportRubCpt
         ' Sorting the DefaultView and binding the binding source to that view makes the report
         ' receive the filtered rows in ascending Cod_Rub order.
         Me.TaxDataSet.TblRubCpt.DefaultView.Sort = sort_by & " " & sort_dir
-        TblRubCptBindingSource.DataSource = Me.TaxDataSet.TblRubCpt.DefaultView
         '*****************************************************************************************************************************
         Me.ReportViewer1.ShowParameterPrompts = True
         Me.ReportViewer1.ZoomMode = Microsoft.Reporting.WinForms.ZoomMode.Percent

@@ -93,15 +93,15 @@ Public Class FrmReportRubriques
         ' The user parameter carries the selected company's display text.
         Dim str_User As String = MainMenuUI.CmbSoc.Text
 
+        ' Bound before the filter is set: Mono's BindingSource clears the RowFilter of a view it takes.
+        ' Binding the DefaultView makes the document filter and the Cod_Rub sort reach the report
+        ' source named "TaxDataSet_V_Rubrique".
+        Me.V_RubriqueBindingSource.DataSource = Me.TaxDataSet.V_Rubrique.DefaultView
         If FrmRubriques.MetroCheckBox1.Checked = False Then
             TaxDataSet.V_Rubrique.DefaultView.RowFilter = "Cod_Doc='" & FrmRubriques.CmbDocument.SelectedValue & "'"
         End If
 
         Me.TaxDataSet.V_Rubrique.DefaultView.Sort = "Cod_Rub" & " " & "ASC"
-
-        ' Binding the DefaultView makes the document filter and the Cod_Rub sort reach the report
-        ' source named "TaxDataSet_V_Rubrique".
-        Me.V_RubriqueBindingSource.DataSource = Me.TaxDataSet.V_Rubrique.DefaultView
 
         ReportViewer1.ShowParameterPrompts = True
 

@@ -89,7 +89,7 @@ Public Module Modal
                                                texts.Add(owner.GetType().Name)
                                                If TypeOf owner Is FileDialog AndAlso file IsNot Nothing Then
                                                    CType(Field(owner, "fileNameComboBox"), ComboBox).Text = file
-                                                   GetType(FileDialog).GetMethod("OnClickOpenSaveButton", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(owner, {Nothing, EventArgs.Empty})
+                                                   f.BeginInvoke(Sub() GetType(FileDialog).GetMethod("OnClickOpenSaveButton", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(owner, {Nothing, EventArgs.Empty}))
                                                Else
                                                    f.DialogResult = DialogResult.Cancel
                                                End If
