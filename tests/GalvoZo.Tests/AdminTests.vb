@@ -1,0 +1,146 @@
+Imports System.IO
+Imports System.Net
+Imports System.Threading
+
+Public Class ActivationTests
+    Inherits TestBase
+
+    <Fact>
+    Public Sub WrongKeyIsRefused()
+        Dim activation As Global.GalvoZo.FrmActivation = Global.GalvoZo.My.Forms.FrmActivation
+        activation.Show()
+        Call GetType(Global.GalvoZo.FrmActivation).GetMethod("Rank2_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(activation, {Nothing, Nothing})
+        activation.TxtCodeAct.Text = "AAAA-BBBB-CCCC-DDDD"
+        Assert.Equal({"Vérifier la clé de produit !!!"}, Modal.Run(Sub() activation.CmdOK.PerformClick()))
+        Assert.Equal("", Global.GalvoZo.My.Settings.product_key_liasse)
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsTheProgramsTitleVersionAndCopyright()
+        Dim about As Global.GalvoZo.FrmAboutMetro = Global.GalvoZo.My.Forms.FrmAboutMetro
+        about.Show()
+        With Global.GalvoZo.My.Application.Info
+            Assert.Equal(.Title, about.TxtTitle2.Text)
+            Assert.Equal("Version {" & .Version.ToString().Substring(0, 3) & "} " & .Copyright, about.TxtVersionCopyright.Text)
+        End With
+    End Sub
+End Class
+
+Public Class UpdateTests
+    Inherits TestBase
+
+    Private ReadOnly notice As String = Path.Combine(Folder, "Check_Updates_Liasse.LOG")
+
+    Public Shared ReadOnly Property Notices As TheoryData(Of String, String, Boolean)
+        Get
+            Dim this As String = "Version {" & Global.GalvoZo.My.Application.Info.Version.ToString().Substring(0, 3) & "}"
+            Return New TheoryData(Of String, String, Boolean) From {{"Liasse" & vbCrLf & this, "C'est la version la plus récente.", False},
+                                                                  {"Liasse" & vbCrLf & "Version {9.9}", "Liasse" & vbCrLf & "Version {9.9}" & vbCrLf, True},
+                                                                  {Nothing, "Pas de connexion internet.", False}}
+        End Get
+    End Property
+
+    <Theory, MemberData(NameOf(Notices))>
+    Public Sub CheckGivesItsVerdictFromTheNotice(ByVal text As String, ByVal verdict As String, ByVal offersUpdate As Boolean)
+        If text IsNot Nothing Then File.WriteAllText(notice, text)
+        Global.GalvoZo.My.Settings.str_link_check = "http://127.0.0.1:1/none"
+        Dim check As Global.GalvoZo.FrmCheckUpdatesMetro = Global.GalvoZo.My.Forms.FrmCheckUpdatesMetro
+        check.Show()
+        Assert.True(WaitFor(Function() Not check.BackgroundWorker1.IsBusy AndAlso check.TextUpdates.Text <> "Veuillez patientez,vérification des mises à jour en cours...", 20))
+        Application.DoEvents()
+        Assert.Equal(verdict, check.TextUpdates.Text)
+        Assert.Equal(offersUpdate, check.BtnUpdate.Visible)
+        Assert.False(File.Exists(notice))
+    End Sub
+
+    <Fact>
+    Public Sub DownloadFetchesTheUpdateIntoTheProgramFolder()
+        Dim content(300000) As Byte
+        Call New Random(1).NextBytes(content)
+        Dim port As Integer = 20000 + New Random().Next(20000)
+        Using server As New HttpListener
+            server.Prefixes.Add("http://127.0.0.1:" & port & "/")
+            server.Start()
+            Dim serve As New Thread(Sub()
+                                        While server.IsListening
+                                            Try
+                                                Dim ctx As HttpListenerContext = server.GetContext()
+                                                ctx.Response.ContentLength64 = content.Length
+                                                If ctx.Request.HttpMethod <> "HEAD" Then ctx.Response.OutputStream.Write(content, 0, content.Length)
+                                                ctx.Response.Close()
+                                            Catch ex As Exception
+                                            End Try
+                                        End While
+                                    End Sub) With {.IsBackground = True}
+            serve.Start()
+            Dim saved As New FrmParamDownloadMetroDriver()
+            saved.Save("http://127.0.0.1:" & port & "/check.log", "http://127.0.0.1:" & port & "/UPDATE-LIASSE.rar")
+            Dim log As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SauveParam.log")
+            Try
+                Dim downloader As Global.GalvoZo.FrmDownloaderMetro = Global.GalvoZo.My.Forms.FrmDownloaderMetro
+                downloader.btnStart_Click(Nothing, Nothing)
+                ' Completed saves the parameters first; WinRAR, which follows, is Windows-only.
+                Assert.True(WaitFor(Function() File.Exists(log), 20))
+                Assert.Equal(content, File.ReadAllBytes(Path.Combine(Folder, "UPDATE-LIASSE.rar")))
+                Assert.Equal(100, downloader.pBarTotalProgress.Value)
+                Assert.StartsWith("Téléchargé 292", downloader.lblTotalProgressDetails.Text)
+                Assert.Contains("|http://127.0.0.1:" & port & "/UPDATE-LIASSE.rar|", File.ReadAllText(log))
+            Finally
+                File.Delete(log)
+                File.Delete(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "AppLog.log"))
+                server.Stop()
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Saves the links through the download settings form.
+    ''' </summary>
+    Private Class FrmParamDownloadMetroDriver
+        Public Sub Save(ByVal check As String, ByVal update As String)
+            Dim links As Global.GalvoZo.FrmParamDownloadMetro = Global.GalvoZo.My.Forms.FrmParamDownloadMetro
+            links.Show()
+            links.TxtLinkCheck.Text = check
+            links.TxtLinkUpdate.Text = update
+            links.CmdSave.PerformClick()
+            Assert.Equal(update, Global.GalvoZo.My.Settings.str_link_update)
+            Assert.Equal(check, Global.GalvoZo.My.Settings.str_link_check)
+        End Sub
+    End Class
+End Class
+
+Public Class AdminTests
+    Inherits TestBase
+
+    Private ReadOnly admin As Global.GalvoZo.FrmAdmin = Global.GalvoZo.My.Forms.FrmAdmin
+
+    Public Sub New()
+        admin.Show()
+    End Sub
+
+    <Fact>
+    Public Sub ShortcutIsWrittenOnTheDesktopOnce()
+        Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", Folder)
+        Try
+            Dim name As String = Global.GalvoZo.My.Application.Info.AssemblyName
+            Modal.Run(Sub() admin.BtnShortcut.PerformClick(), DialogResult.Yes)
+            Dim link As String = File.ReadAllText(Path.Combine(Folder, name & ".lnk"))
+            Assert.Contains("TargetPath=" & AppDomain.CurrentDomain.BaseDirectory & name & ".exe", link)
+            Assert.Equal({"Le raccourci " & name & " existe déjà"}, Modal.Run(Sub() admin.BtnShortcut.PerformClick(), DialogResult.Yes))
+        Finally
+            Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", Nothing)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub RepairCompactsTheDatabaseAndKeepsACopy()
+        SeedCompanies()
+        Modal.Run(Sub() admin.BtnRepair.PerformClick())
+        Assert.True(File.Exists(Path.Combine(Folder, "DataCopy", "Tax.mdb")))
+        Assert.False(File.Exists(Path.Combine(Folder, "Compact_Tax.mdb")))
+        Assert.Equal(2L, Sql("SELECT Count(*) FROM TblSociete"))
+        ClassCon.str_cod_company = "002"
+        ClassCon.Company_Name()
+        Assert.Equal("Beta", ClassCon.str_company)
+    End Sub
+End Class
