@@ -127,6 +127,7 @@ Partial Class FrmDocuments
         Me.TblDocumentBindingNavigator.BackColor = System.Drawing.Color.White
         Me.TblDocumentBindingNavigator.BindingSource = Me.TblDocumentBindingSource
         Me.TblDocumentBindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.TblDocumentBindingNavigator.CountItemFormat = "de {0}"
         Me.TblDocumentBindingNavigator.DeleteItem = Nothing
         Me.TblDocumentBindingNavigator.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.TblDocumentBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CmdAdd, Me.CmdEdit, Me.CmdDelete, Me.ToolStripSeparator1, Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.CmdRefresh, Me.ToolStripSeparator2, Me.CmdExit})

@@ -161,6 +161,7 @@ Partial Class FrmExercices
         Me.TblExerciceBindingNavigator.BackColor = System.Drawing.Color.White
         Me.TblExerciceBindingNavigator.BindingSource = Me.TblExerciceBindingSource
         Me.TblExerciceBindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.TblExerciceBindingNavigator.CountItemFormat = "de {0}"
         Me.TblExerciceBindingNavigator.DeleteItem = Nothing
         Me.TblExerciceBindingNavigator.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.TblExerciceBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CmdAdd, Me.CmdEdit, Me.CmdDelete, Me.ToolStripSeparator1, Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.CmdRefresh, Me.ToolStripSeparator2, Me.CmdExit})

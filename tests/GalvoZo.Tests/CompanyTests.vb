@@ -92,6 +92,14 @@ Public Class CompanyTests
     End Sub
 
     <Fact>
+    Public Sub AnEmptyListLeavesOnlyAddAndRefresh()
+        Sql("DELETE FROM TblSociete")
+        companies.CmdRefresh.PerformClick()
+        Assert.Equal("de 0", companies.BindingNavigatorCountItem.Text)
+        Assert.Equal({False, False, False, False, True}, {companies.CmdEdit.Enabled, companies.CmdDelete.Enabled, companies.CmdDefaultCompany.Enabled, companies.CmdLogo.Enabled, companies.CmdAdd.Enabled})
+    End Sub
+
+    <Fact>
     Public Sub ClosingRefreshesTheMainMenu()
         Sql("UPDATE TblSociete SET Lib_Soc = 'Alpha Plus' WHERE Cod_Soc = '001'")
         companies.Close()
