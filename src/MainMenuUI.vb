@@ -14,8 +14,8 @@ Public Class MainMenuUI
             Me.TblExerciceTableAdapter.Fill(Me.TaxDataSet.TblExercice)
             Me.TblDocumentTableAdapter.Fill(Me.TaxDataSet.TblDocument)
             ' The default company is kept by its label; without it the first company is chosen.
-            CmbSoc.SelectedIndex = Math.Max(CmbSoc.FindStringExact(My.Settings.default_company), Math.Min(0, CmbSoc.Items.Count - 1))
-            CmbDoc.SelectedIndex = Math.Min(0, CmbDoc.Items.Count - 1)
+            CmbSoc.SelectedIndex = CmbSoc.FindStringExact(My.Settings.default_company)
+            ChooseFirst()
             CmbSoc_SelectedIndexChanged(Nothing, Nothing)
         Catch ex As Exception
             MessageBox.Show(Me, ex.Message, My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -25,6 +25,20 @@ Public Class MainMenuUI
     Private Sub CmbSoc_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CmbSoc.SelectedIndexChanged
         TblExerciceBindingSource.Filter = "Cod_Soc='" & CmbSoc.SelectedValue & "'"
         CmbEx.SelectedIndex = Math.Min(0, CmbEx.Items.Count - 1)
+    End Sub
+
+    ''' <summary>
+    ''' Mono leaves a bound combo without a choice when its list is filled again (as the other forms
+    ''' do when they close); the first item is chosen then, as WinForms does on Windows.
+    ''' </summary>
+    Private Sub ChoiceList_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles TblSocieteBindingSource.ListChanged, TblExerciceBindingSource.ListChanged, TblDocumentBindingSource.ListChanged
+        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf ChooseFirst))
+    End Sub
+
+    Private Sub ChooseFirst()
+        For Each cmb As ComboBox In {CmbSoc, CmbEx, CmbDoc}
+            If cmb.SelectedIndex < 0 AndAlso cmb.Items.Count > 0 Then cmb.SelectedIndex = 0
+        Next
     End Sub
 
     ''' <summary>

@@ -103,7 +103,9 @@ Public Class CompanyTests
     Public Sub ClosingRefreshesTheMainMenu()
         Sql("UPDATE TblSociete SET Lib_Soc = 'Alpha Plus' WHERE Cod_Soc = '001'")
         companies.Close()
-        Assert.Equal("Alpha Plus", menu.TaxDataSet.TblSociete.FindByCod_Soc("001").Lib_Soc)
+        Application.DoEvents()
+        Assert.Equal("Alpha Plus", menu.CmbSoc.Text)
+        Assert.Equal("2025", menu.CmbEx.Text)
     End Sub
 
     Public Shared ReadOnly Property EmptyFields As TheoryData(Of String, String)
