@@ -41,6 +41,15 @@ Public Class StartTests
         Assert.Equal("0", Global.GalvoZo.My.Settings.str_theme)
     End Sub
 
+    <Fact>
+    Public Sub SavedSettingsKeepTheirDefaults()
+        Global.GalvoZo.My.Settings.Save()
+        Global.GalvoZo.My.Settings.Reload()
+        Assert.Equal("http://203.0.113.10/Update%204%20Liasse/UPDATE-LIASSE.rar", Global.GalvoZo.My.Settings.str_link_update)
+        Assert.Equal(3, Global.GalvoZo.My.Settings.splashscreen_timeout)
+        Assert.Equal(Folder, Global.GalvoZo.My.Settings.str_db_path)
+    End Sub
+
     Private Function Login(ByVal user As String, ByVal pass As String) As List(Of String)
         Dim frm As Global.GalvoZo.LoginForm = Global.GalvoZo.My.Forms.LoginForm
         frm.Show()
