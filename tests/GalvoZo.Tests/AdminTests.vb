@@ -40,41 +40,59 @@ Public Class UpdateTests
         End Get
     End Property
 
+    ''' <summary>
+    ''' A web server on 127.0.0.1 that serves one file, and answers 404 to any other path.
+    ''' </summary>
+    Private Shared Function Serve(ByRef port As Integer, ByVal path As String, ByVal content As Byte()) As HttpListener
+        port = 20000 + New Random().Next(20000)
+        Dim server As New HttpListener
+        server.Prefixes.Add("http://127.0.0.1:" & port & "/")
+        server.Start()
+        Dim worker As New Thread(Sub()
+                                     While server.IsListening
+                                         Try
+                                             Dim ctx As HttpListenerContext = server.GetContext()
+                                             If ctx.Request.Url.AbsolutePath <> path OrElse content Is Nothing Then
+                                                 ctx.Response.StatusCode = 404
+                                             Else
+                                                 ctx.Response.ContentLength64 = content.Length
+                                                 If ctx.Request.HttpMethod <> "HEAD" Then ctx.Response.OutputStream.Write(content, 0, content.Length)
+                                             End If
+                                             ctx.Response.Close()
+                                         Catch ex As Exception
+                                         End Try
+                                     End While
+                                 End Sub) With {.IsBackground = True}
+        worker.Start()
+        Return server
+    End Function
+
     <Theory, MemberData(NameOf(Notices))>
     Public Sub CheckGivesItsVerdictFromTheNotice(ByVal text As String, ByVal verdict As String, ByVal offersUpdate As Boolean)
+        ' The notice is both served at the check link and already in the folder: the check pings a
+        ' name first, and without an answer it reads the notice that is there.
         If text IsNot Nothing Then File.WriteAllText(notice, text)
-        Global.GalvoZo.My.Settings.str_link_check = "http://127.0.0.1:1/none"
-        Dim check As Global.GalvoZo.FrmCheckUpdatesMetro = Global.GalvoZo.My.Forms.FrmCheckUpdatesMetro
-        check.Show()
-        Assert.True(WaitFor(Function() Not check.BackgroundWorker1.IsBusy AndAlso check.TextUpdates.Text <> "Veuillez patientez,vérification des mises à jour en cours...", 20))
-        Application.DoEvents()
-        Assert.Equal(verdict, check.TextUpdates.Text)
-        Assert.Equal(offersUpdate, check.BtnUpdate.Visible)
-        Assert.False(File.Exists(notice))
+        Dim port As Integer
+        Using server As HttpListener = Serve(port, "/check.log", If(text Is Nothing, Nothing, System.Text.Encoding.ASCII.GetBytes(text)))
+            Global.GalvoZo.My.Settings.str_link_check = "http://127.0.0.1:" & port & "/check.log"
+            Dim check As Global.GalvoZo.FrmCheckUpdatesMetro = Global.GalvoZo.My.Forms.FrmCheckUpdatesMetro
+            check.Show()
+            Assert.True(WaitFor(Function() Not check.BackgroundWorker1.IsBusy AndAlso check.TextUpdates.Text <> "Veuillez patientez,vérification des mises à jour en cours...", 20))
+            Application.DoEvents()
+            Assert.Equal(verdict, check.TextUpdates.Text)
+            Assert.Equal(offersUpdate, check.BtnUpdate.Visible)
+            Assert.False(File.Exists(notice))
+            server.Stop()
+        End Using
     End Sub
 
     <Fact>
     Public Sub DownloadFetchesTheUpdateIntoTheProgramFolder()
         Dim content(300000) As Byte
         Call New Random(1).NextBytes(content)
-        Dim port As Integer = 20000 + New Random().Next(20000)
-        Using server As New HttpListener
-            server.Prefixes.Add("http://127.0.0.1:" & port & "/")
-            server.Start()
-            Dim serve As New Thread(Sub()
-                                        While server.IsListening
-                                            Try
-                                                Dim ctx As HttpListenerContext = server.GetContext()
-                                                ctx.Response.ContentLength64 = content.Length
-                                                If ctx.Request.HttpMethod <> "HEAD" Then ctx.Response.OutputStream.Write(content, 0, content.Length)
-                                                ctx.Response.Close()
-                                            Catch ex As Exception
-                                            End Try
-                                        End While
-                                    End Sub) With {.IsBackground = True}
-            serve.Start()
-            Dim saved As New FrmParamDownloadMetroDriver()
-            saved.Save("http://127.0.0.1:" & port & "/check.log", "http://127.0.0.1:" & port & "/UPDATE-LIASSE.rar")
+        Dim port As Integer
+        Using server As HttpListener = Serve(port, "/UPDATE-LIASSE.rar", content)
+            SaveLinks("http://127.0.0.1:" & port & "/check.log", "http://127.0.0.1:" & port & "/UPDATE-LIASSE.rar")
             Dim log As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SauveParam.log")
             Try
                 Dim downloader As Global.GalvoZo.FrmDownloaderMetro = Global.GalvoZo.My.Forms.FrmDownloaderMetro
@@ -96,17 +114,15 @@ Public Class UpdateTests
     ''' <summary>
     ''' Saves the links through the download settings form.
     ''' </summary>
-    Private Class FrmParamDownloadMetroDriver
-        Public Sub Save(ByVal check As String, ByVal update As String)
-            Dim links As Global.GalvoZo.FrmParamDownloadMetro = Global.GalvoZo.My.Forms.FrmParamDownloadMetro
-            links.Show()
-            links.TxtLinkCheck.Text = check
-            links.TxtLinkUpdate.Text = update
-            links.CmdSave.PerformClick()
-            Assert.Equal(update, Global.GalvoZo.My.Settings.str_link_update)
-            Assert.Equal(check, Global.GalvoZo.My.Settings.str_link_check)
-        End Sub
-    End Class
+    Private Shared Sub SaveLinks(ByVal check As String, ByVal update As String)
+        Dim links As Global.GalvoZo.FrmParamDownloadMetro = Global.GalvoZo.My.Forms.FrmParamDownloadMetro
+        links.Show()
+        links.TxtLinkCheck.Text = check
+        links.TxtLinkUpdate.Text = update
+        links.CmdSave.PerformClick()
+        Assert.Equal(update, Global.GalvoZo.My.Settings.str_link_update)
+        Assert.Equal(check, Global.GalvoZo.My.Settings.str_link_check)
+    End Sub
 End Class
 
 Public Class AdminTests
