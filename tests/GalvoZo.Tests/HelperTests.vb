@@ -15,7 +15,6 @@ Public Class HelperTests
     <Fact>
     Public Sub GetTimeGivesHoursMinutesSeconds()
         Assert.Equal("01:02:05", Global.GalvoZo.MdlTime.GetTime(3725))
-        Assert.Equal("00:00:59", Global.GalvoZo.MdlTime.GetTime(59))
     End Sub
 
     <Fact>

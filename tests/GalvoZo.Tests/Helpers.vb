@@ -63,6 +63,7 @@ Public MustInherit Class TestBase
             If p.CanWrite Then p.SetValue(Global.GalvoZo.My.MyProject.Forms, Nothing)
         Next
         ClassCon.sqlcon.Close()
+        Directory.Delete(Folder, True)
     End Sub
 End Class
 
