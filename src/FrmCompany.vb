@@ -253,16 +253,17 @@ Public Class FrmCompany
                         CmdDefaultCompany.Text = Nothing
                     End If
 
-                    ' The row is removed from the grid directly instead of reloading. Selection
+                    ' The row is removed from the list directly instead of reloading. Selection
                     ' moves to the row above, or to the new first row: deleting row 3 selects row
-                    ' 2, deleting row 0 selects the former row 1.
+                    ' 2, deleting row 0 selects the former row 1. The row goes through the
+                    ' BindingSource: Mono's Rows.Remove on a bound grid drops its last row instead.
                     If Me.TblSocieteDataGridView.Rows.Count >= 2 Then
                         Dim r As Integer = Me.TblSocieteDataGridView.CurrentCell.RowIndex - 1
                         If r < 0 Then r = 0
-                        Me.TblSocieteDataGridView.Rows.Remove(Me.TblSocieteDataGridView.SelectedRows(0))
+                        Me.TblSocieteBindingSource.Remove(Me.TblSocieteDataGridView.SelectedRows(0).DataBoundItem)
                         Me.TblSocieteDataGridView.Rows(r).Selected = True 'To set the selection track.
                     Else
-                        Me.TblSocieteDataGridView.Rows.Remove(Me.TblSocieteDataGridView.SelectedRows(0))
+                        Me.TblSocieteBindingSource.Remove(Me.TblSocieteDataGridView.SelectedRows(0).DataBoundItem)
                     End If
                 Else
                     Exit Sub

@@ -180,6 +180,8 @@ Public Class FrmExercices
                 End With
 
                 'Recupérer la ligne à sélectionnée aprés suppression
+                ' The row goes through the BindingSource: Mono's Rows.Remove on a bound grid drops
+                ' its last row and keeps the deleted one.
                 Existance = TblExerciceDataGridView.Rows.Count >= 2
                 If Existance = True Then
                     If TblExerciceDataGridView.CurrentCell.RowIndex = 0 Then
@@ -187,10 +189,10 @@ Public Class FrmExercices
                     Else
                         LigneNumero = TblExerciceDataGridView.CurrentCell.RowIndex - 1
                     End If
-                    TblExerciceDataGridView.Rows.Remove(Me.TblExerciceDataGridView.SelectedRows(0))
+                    TblExerciceBindingSource.Remove(Me.TblExerciceDataGridView.SelectedRows(0).DataBoundItem)
                     TblExerciceDataGridView.Rows(LigneNumero).Selected = True
                 Else
-                    TblExerciceDataGridView.Rows.Remove(Me.TblExerciceDataGridView.SelectedRows(0))
+                    TblExerciceBindingSource.Remove(Me.TblExerciceDataGridView.SelectedRows(0).DataBoundItem)
                 End If
             Else
                 Exit Sub

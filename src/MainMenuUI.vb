@@ -124,7 +124,16 @@ Public Class MainMenuUI
         Me.Close()
     End Sub
 
+    ''' <summary>
+    ''' Ends the program. The settings saved in this session go to SauveParam.log first, since the
+    ''' next start restores them from it.
+    ''' </summary>
     Private Sub MainMenuUI_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Try
+            Sauve_Param_Global()
+            System.IO.File.WriteAllText(AppDomain.CurrentDomain.BaseDirectory & "SauveParam.log", strSauveParam & Environment.NewLine)
+        Catch ex As Exception
+        End Try
         LoginForm.Close()
     End Sub
 

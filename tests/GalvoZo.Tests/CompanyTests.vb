@@ -74,10 +74,14 @@ Public Class CompanyTests
         SelectCompany("001")
         Assert.Equal({"Vous n'avez pas le droit de supprimer la société actuelle"}, Modal.Run(Sub() companies.CmdDelete.PerformClick(), DialogResult.Yes))
         Assert.Equal("Alpha", Lib_Soc("001"))
+        Sql("INSERT INTO TblSociete (Cod_Soc, Lib_Soc) VALUES ('003','Gamma')")
+        companies.CmdRefresh.PerformClick()
         SelectCompany("002")
         Modal.Run(Sub() companies.CmdDelete.PerformClick(), DialogResult.Yes)
         Assert.Null(Lib_Soc("002"))
-        Assert.Equal(1, companies.TblSocieteDataGridView.Rows.Count)
+        Assert.Equal({"001", "003"}, companies.TblSocieteDataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToArray())
+        Assert.True(companies.TblSocieteDataGridView.Rows(0).Selected)
+        Assert.Equal("de 2", companies.BindingNavigatorCountItem.Text)
     End Sub
 
     <Fact>

@@ -58,7 +58,9 @@ Public Class ExerciceTests
         Modal.Run(Sub() years.CmdDelete.PerformClick(), DialogResult.Yes)
         Assert.Null(Year("2025"))
         Assert.NotNull(Year("2026"))
-        Assert.Equal(1, years.TblExerciceDataGridView.Rows.Count)
+        Assert.Equal({"2026"}, years.TblExerciceDataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToArray())
+        Assert.True(years.TblExerciceDataGridView.Rows(0).Selected)
+        Assert.Equal("de 1", years.BindingNavigatorCountItem.Text)
     End Sub
 
     <Fact>

@@ -42,6 +42,27 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub SettingsSavedInTheSessionAreRestoredAtTheNextStart()
+        ClassCon.Sauve_Param_Global()
+        File.WriteAllText(log, ClassCon.strSauveParam)
+        SeedCompanies()
+        Dim menu = OpenMainMenu("Alpha")
+        Dim companies As Global.GalvoZo.FrmCompany = Global.GalvoZo.My.Forms.FrmCompany
+        companies.Show()
+        companies.TblSocieteDataGridView.CurrentCell = companies.TblSocieteDataGridView.Rows(1).Cells(0)
+        companies.CmdDefaultCompany.PerformClick()
+        Dim links As Global.GalvoZo.FrmParamDownloadMetro = Global.GalvoZo.My.Forms.FrmParamDownloadMetro
+        links.Show()
+        links.TxtLinkUpdate.Text = "http://127.0.0.1/u.rar"
+        links.CmdSave.PerformClick()
+        menu.Close()
+        Global.GalvoZo.My.Settings.Reset()
+        Call New App().Initialize()
+        Assert.Equal("Beta", Global.GalvoZo.My.Settings.default_company)
+        Assert.Equal("http://127.0.0.1/u.rar", Global.GalvoZo.My.Settings.str_link_update)
+    End Sub
+
+    <Fact>
     Public Sub SavedSettingsKeepTheirDefaults()
         Global.GalvoZo.My.Settings.Save()
         Global.GalvoZo.My.Settings.Reload()
