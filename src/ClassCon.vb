@@ -123,6 +123,7 @@ Public Class ClassCon
                 End If
             Next
             fsRead.Close()
+            fsWrite.Close()
 
             Dim file As System.IO.FileStream
             file = New System.IO.FileStream(str_db_path & "Tax.mdb", System.IO.FileMode.Open)
@@ -139,7 +140,8 @@ Public Class ClassCon
             fsWrite.Close()
 
         Catch ex As Exception
-
+            ' The caller tells the user that the repair failed.
+            Throw
         End Try
 
     End Sub

@@ -36,7 +36,7 @@ Public Class FrmAboutMetro
         TxtCompany.Text = My.Application.Info.CompanyName
         TxtTitle2.Text = My.Application.Info.Title
         TxtInfos.Text = My.Application.Info.Description
-        TxtVersionCopyright.Text = String.Format("Version {0}", "{" & My.Application.Info.Version.ToString.Substring(0, 3) & "}") & " " & My.Application.Info.Copyright
+        TxtVersionCopyright.Text = String.Format("Version {0}", "{" & My.Application.Info.Version.ToString(2) & "}") & " " & My.Application.Info.Copyright
     End Sub
 #End Region
 
@@ -76,10 +76,9 @@ Public Class FrmAboutMetro
     Private Sub Form_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PnlHead.MouseDown, LblTitle.MouseDown, PicIcon.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Me.isMouseDown = True
-            ' e.X and e.Y are relative to the pressed control, so the form is placed at the cursor
-            ' minus that point. At screen (500, 300) with a press at (20, 10), the form moves to
-            ' (480, 290).
-            Me.mouseOffset = New Point(-e.X, -e.Y)
+            ' The offset is the form's position from the screen cursor, so MouseMove can add it
+            ' straight to the cursor wherever the header, label or icon was pressed.
+            Me.mouseOffset = New Point(Left - MousePosition.X, Top - MousePosition.Y)
         End If
     End Sub
 

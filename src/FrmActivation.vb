@@ -64,7 +64,7 @@ Public Class FrmActivation
     Private Sub FrmActivation_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
 
 
-        Me.TxtTitle.Text = My.Application.Info.Title & " " & String.Format("Version {0}", ("{" & My.Application.Info.Version.ToString.Substring(0, 3)) & "}") & " " & My.Application.Info.Copyright
+        Me.TxtTitle.Text = My.Application.Info.Title & " " & String.Format("Version {0}", ("{" & My.Application.Info.Version.ToString(2)) & "}") & " " & My.Application.Info.Copyright
         If My.Settings.product_key_liasse = "KM15-02KN-ZOR6-A705" Then
             Rank1_Click(Nothing, Nothing)
         ElseIf My.Settings.product_key_liasse = "SL29-38ZR-AOR9-C625" Then
@@ -105,7 +105,7 @@ Public Class FrmActivation
     Private Sub Form_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
         If e.Button = Windows.Forms.MouseButtons.Left Then
             isMouseDown = True
-            mouseOffset = New Point(-e.X, -e.Y)
+            mouseOffset = New Point(Left - MousePosition.X, Top - MousePosition.Y)
         End If
     End Sub
     Private Sub BtnMinimaze_Click(sender As System.Object, e As System.EventArgs) Handles BtnMinimaze.Click

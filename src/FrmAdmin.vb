@@ -14,7 +14,13 @@ Public Class FrmAdmin
     ''' </summary>
     Private Sub BtnRepair_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnRepair.Click
         ClassCon.sqlcon.Close()
-        ClassCon.Repair_DB()
+        Try
+            ClassCon.Repair_DB()
+        Catch ex As Exception
+            ClassCon.sqlcon.Open()
+            MessageBox.Show(Me, ex.Message, "Administration", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End Try
         ClassCon.sqlcon.Open()
         MessageBox.Show(Me, "Réparation de la base de données terminée", "Administration", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
@@ -43,7 +49,7 @@ Public Class FrmAdmin
     Private Sub Form_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles PnlHead.MouseDown, LblTitle.MouseDown, PicIcon.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Left Then
             isMouseDown = True
-            mouseOffset = New Point(-e.X, -e.Y)
+            mouseOffset = New Point(Left - MousePosition.X, Top - MousePosition.Y)
         End If
     End Sub
 End Class

@@ -27,9 +27,12 @@ Partial Class FrmCheckUpdatesMetro
 
             End If
         Catch ex As Exception
-            LogoPictureBox.Image = My.Resources.dislike100
-            BtnUpdate.Hide()
-            TextUpdates.Text = "Pas de connexion internet."
+            ' The controls belong to the window's thread.
+            Invoke(Sub()
+                       LogoPictureBox.Image = My.Resources.dislike100
+                       BtnUpdate.Hide()
+                       TextUpdates.Text = "Pas de connexion internet."
+                   End Sub)
             Exit Sub
         End Try
         Try
@@ -40,16 +43,19 @@ Partial Class FrmCheckUpdatesMetro
 
             End If
 
-            Dim objWC As WebClient = New WebClient
-            objWC.DownloadFile(My.Settings.str_link_check, My.Settings.str_startup_path & "\" & "Check_Updates_Liasse.LOG")
+            Using objWC As WebClient = New WebClient
+                objWC.DownloadFile(My.Settings.str_link_check, My.Settings.str_startup_path & "\" & "Check_Updates_Liasse.LOG")
+            End Using
         Catch ex As Exception
             ' An exception whose message starts with this text writes no file and sets no message,
             ' so the completed handler ends on the no-connection branch.
             If ex.Message.StartsWith("Le nom distant") Then
             Else
-                LogoPictureBox.Image = My.Resources.like100
-                BtnUpdate.Hide()
-                TextUpdates.Text = ex.Message
+                Invoke(Sub()
+                           LogoPictureBox.Image = My.Resources.like100
+                           BtnUpdate.Hide()
+                           TextUpdates.Text = ex.Message
+                       End Sub)
 
                 Exit Sub
 
@@ -82,7 +88,7 @@ Partial Class FrmCheckUpdatesMetro
             ' With no notice file, the box still holds the waiting text or a DoWork message. That
             ' text lacks "Version", so the window reports no connection.
             If TextUpdates.Text.Contains("Version") Then
-                If TextUpdates.Text.Contains(String.Format("Version {0}", "{" + My.Application.Info.Version.ToString.Substring(0, 3) + "}")) Then
+                If TextUpdates.Text.Contains(String.Format("Version {0}", "{" + My.Application.Info.Version.ToString(2) + "}")) Then
                     LogoPictureBox.Image = My.Resources.like100
                     BtnUpdate.Hide()
                     TextUpdates.Text = "C'est la version la plus récente."
@@ -117,7 +123,7 @@ Partial Class FrmCheckUpdatesMetro
         LogoPictureBox.Image = My.Resources.animatedcat_updates
         TextUpdates.Text = "Veuillez patientez,vérification des mises à jour en cours..."
         LabelProductName.Text = My.Application.Info.Title
-        LabelVersion.Text = String.Format("Version {0}", "{" + My.Application.Info.Version.ToString.Substring(0, 3) + "}")
+        LabelVersion.Text = String.Format("Version {0}", "{" + My.Application.Info.Version.ToString(2) + "}")
         LabelCopyright.Text = My.Application.Info.Copyright
         LabelCompanyName.Text = My.Application.Info.CompanyName
         TextBoxDescription.Text = My.Application.Info.Description
@@ -186,7 +192,7 @@ Partial Class FrmCheckUpdatesMetro
     Private Sub Form_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
         If e.Button = Windows.Forms.MouseButtons.Left Then
             isMouseDown = True
-            mouseOffset = New Point(-e.X, -e.Y)
+            mouseOffset = New Point(Left - MousePosition.X, Top - MousePosition.Y)
         End If
     End Sub
 

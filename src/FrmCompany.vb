@@ -143,9 +143,9 @@ Public Class FrmCompany
 
         FrmSaveCompany.CmdSave.Tag = "ADD"
         FrmSaveCompany.PicIcon.Image = My.Resources.Resources.addmetrowhite32
-        ' Proposes the next code from the row count, padded to three digits: 4 rows give "004".
-        ' The field stays editable.
-        FrmSaveCompany.Cod_socTextBox.Text = (Me.TblSocieteDataGridView.Rows.Count + 1).ToString.PadLeft(3, "0"c)
+        ' Proposes the code after the highest one, padded to three digits: "003" gives "004", even
+        ' when an earlier company was deleted. The field stays editable.
+        FrmSaveCompany.Cod_socTextBox.Text = (Val(Me.TaxDataSet.TblSociete.Compute("Max(Cod_Soc)", "").ToString) + 1).ToString.PadLeft(3, "0"c)
         FrmSaveCompany.Cod_socTextBox.Enabled = True
         FrmSaveCompany.Lib_SocTextBox.Text = Nothing
         FrmSaveCompany.TxtAbr.Text = Nothing
@@ -341,6 +341,8 @@ Public Class FrmCompany
                 ' The bitmap is only for display. The column receives the file's raw bytes,
                 ' unchanged and not re-encoded.
                 Dim Bmp As Image = New Bitmap(open.FileName)
+                ' The previous bitmap is released, and with it the file it was read from.
+                If LOGOPictureBox.Image IsNot Nothing Then LOGOPictureBox.Image.Dispose()
                 LOGOPictureBox.Image = Bmp
 
                 Dim dt As New DataTable
@@ -451,9 +453,9 @@ Public Class FrmCompany
     Private Sub Form_MouseDown(sender As Object, e As MouseEventArgs) Handles LblTitle.MouseDown, PicIcon.MouseDown, PnlHead.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Left Then
             isMouseDown = True
-            ' The offset is stored negated so MouseMove can add it straight to the screen cursor
-            ' position.
-            mouseOffset = New Point(-e.X, -e.Y)
+            ' The offset is the form's position from the screen cursor, so MouseMove can add it
+            ' straight to the cursor wherever the header, label or icon was pressed.
+            mouseOffset = New Point(Left - MousePosition.X, Top - MousePosition.Y)
         End If
     End Sub
 

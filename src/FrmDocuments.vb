@@ -118,9 +118,9 @@ Public Class FrmDocuments
     Private Sub Form_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PnlHead.MouseDown, LblTitle.MouseDown, PicIcon.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Left Then
             isMouseDown = True
-            ' The offset is the negated grab point. Grabbed at (10,5) with the mouse at screen
-            ' (300,200), the form moves to (290,195).
-            mouseOffset = New Point(-e.X, -e.Y)
+            ' The offset is the form's position from the screen cursor, so MouseMove can add it
+            ' straight to the cursor wherever the header, label or icon was pressed.
+            mouseOffset = New Point(Left - MousePosition.X, Top - MousePosition.Y)
         End If
     End Sub
 End Class

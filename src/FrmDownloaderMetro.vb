@@ -151,10 +151,18 @@ Public Class FrmDownloaderMetro
             proc.StartInfo.FileName = "winrar.exe"
             proc.StartInfo.Arguments = " x -y """ & My.Settings.str_startup_path & "\" & "UPDATE-LIASSE.rar"" """ & My.Settings.str_startup_path & """"
             proc.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
-            proc.Start()
-            proc.WaitForExit()
-            Create_Install_File()
-            Process.Start(My.Settings.str_startup_path & "\" & "UPDATE-LIASSE" & "\Install.bat")
+            ' Without WinRAR, or when the extraction fails, the install is not run and the
+            ' program stays open.
+            Try
+                proc.Start()
+                proc.WaitForExit()
+                If proc.ExitCode <> 0 Then Throw New Exception("winrar.exe : code " & proc.ExitCode)
+                Create_Install_File()
+                Process.Start(My.Settings.str_startup_path & "\" & "UPDATE-LIASSE" & "\Install.bat")
+            Catch ex As Exception
+                MessageBox.Show(Me, ex.Message, My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End Try
             End
 
 
@@ -249,7 +257,7 @@ Public Class FrmDownloaderMetro
     Private Sub Form_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
         If e.Button = Windows.Forms.MouseButtons.Left Then
             isMouseDown = True
-            mouseOffset = New Point(-e.X, -e.Y)
+            mouseOffset = New Point(Left - MousePosition.X, Top - MousePosition.Y)
         End If
     End Sub
 

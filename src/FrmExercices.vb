@@ -79,6 +79,8 @@ Public Class FrmExercices
                     ' box after about one second.
                     Timer1.Start()
                     MessageBox.Show(FrmSaveExercice, "Exercice ajouté avec succès", "Exercices", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    ' Answered before the tick, the box is gone: the tick must not send Enter elsewhere.
+                    Timer1.Stop()
                     Load_Data()
                     FrmSaveExercice.Close()
                 Case "EDIT"
@@ -273,9 +275,9 @@ Public Class FrmExercices
     End Sub
     Private Sub Form_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PnlHead.MouseDown, LblTitle.MouseDown, PicIcon.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Left Then
-            ' The offset is the negated press point in the sender. For example, pressing at (10,5)
-            ' with the cursor at (300,200) moves the form to (290,195).
-            mouseOffset = New Point(-e.X, -e.Y)
+            ' The offset is the form's position from the screen cursor, so MouseMove can add it
+            ' straight to the cursor wherever the header, label or icon was pressed.
+            mouseOffset = New Point(Left - MousePosition.X, Top - MousePosition.Y)
             isMouseDown = True
         End If
     End Sub

@@ -58,7 +58,7 @@ Public Class FrmParamDownloadMetro
     Private Sub Form_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles PnlHead.MouseDown, LblTitle.MouseDown, PicIcon.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Left Then
             isMouseDown = True
-            mouseOffset = New Point(-e.X, -e.Y)
+            mouseOffset = New Point(Left - MousePosition.X, Top - MousePosition.Y)
         End If
     End Sub
 

@@ -27,7 +27,7 @@ Public Class FrmReportBalance
     End Sub
     Private Sub Load_Pages_Count()
         Me.BindingNavigatorPositionItem.Text = ReportViewer1.CurrentPage
-        Me.BindingNavigatorCountItem.Text = "of {" & Me.ReportViewer1.LocalReport.GetTotalPages & "}"
+        Me.BindingNavigatorCountItem.Text = "of " & Me.ReportViewer1.LocalReport.GetTotalPages
         ' With 0 or 1 pages, every navigation button is disabled.
         If ReportViewer1.LocalReport.GetTotalPages = 1 Or ReportViewer1.LocalReport.GetTotalPages = 0 Then
             BindingNavigatorMoveFirstItem.Enabled = False
@@ -60,10 +60,6 @@ Public Class FrmReportBalance
     End Sub
     Private Sub FrmReportBalance_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.ReportViewer1.ShowParameterPrompts = True
-        If CmbZoom.Text = Nothing Then
-            ' On first load the combo is empty. Selecting index 0 fires SelectedIndexChanged.
-            CmbZoom.SelectedIndex = 0
-        End If
         ' ----------------------------------- load_company_code -------------------------------------------------------------
         TblSocieteBindingSource.Filter = "Cod_Soc='" & Convert.ToString(MainMenuUI.CmbSoc.SelectedValue).Replace("'", "''") & "'"
         ' The filter is already on the binding source. With ClearBeforeFill set, Fill replaces the
@@ -79,9 +75,11 @@ Public Class FrmReportBalance
         TblBalanceBindingSource.DataSource = Me.TaxDataSet.TblBalance.DefaultView
         ' ------------------------Report Parameter and Properties For Layout and Page Zoom Behaviors
         ReportViewer1.ShowParameterPrompts = True
-        ' This runs after the combo selection above, so it replaces the page-width mode that
-        ' selecting index 0 set.
         ReportViewer1.ZoomMode = ZoomMode.Percent
+        If CmbZoom.Text = Nothing Then
+            ' On first load the combo is empty. Selecting index 0 fires SelectedIndexChanged.
+            CmbZoom.SelectedIndex = 0
+        End If
         Dim Date_Time As New ReportParameter("Date_Time", DateStr)
         Dim Page_Number As New ReportParameter("Page_Number", "")
         ClassCon.str_cod_company = MainMenuUI.CmbSoc.SelectedValue
@@ -207,9 +205,9 @@ Public Class FrmReportBalance
         Me.ReportViewer1.CurrentPage = Me.ReportViewer1.LocalReport.GetTotalPages
         Call Load_Pages_Count()
     End Sub
-    Private Sub FrmReportBalance_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
-        ' Page totals are only known after RefreshReport in Load has rendered the report, so the
-        ' count is read here rather than in Load.
+    Private Sub FrmReportBalance_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown, ReportViewer1.RenderingComplete
+        ' Page totals are only known once RefreshReport in Load has rendered the report, so the
+        ' count is read when the rendering completes and when the form is shown.
         Load_Pages_Count()
         ' Opacity runs from 0 to 1, and larger values are clamped, so 100 means fully opaque.
         Opacity = 100
@@ -251,7 +249,7 @@ Public Class FrmReportBalance
     Private Sub Form_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
         If e.Button = Windows.Forms.MouseButtons.Left Then
             isMouseDown = True
-            mouseOffset = New Point(-e.X, -e.Y)
+            mouseOffset = New Point(Left - MousePosition.X, Top - MousePosition.Y)
         End If
     End Sub
     Private Sub PnlHead_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PnlHead.DoubleClick, LblTitle.DoubleClick, PicIcon.DoubleClick

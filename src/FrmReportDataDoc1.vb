@@ -24,8 +24,7 @@ Public Class FrmReportDataDoc1
     ' Load Pages Count
     Private Sub Load_Pages_Count()
         BindingNavigatorPositionItem.Text = CStr(ReportViewer1.CurrentPage)
-        ' Braces are kept literally, e.g. 12 pages shows "of {12}".
-        BindingNavigatorCountItem.Text = "of {" & CStr(ReportViewer1.LocalReport.GetTotalPages()) & "}"
+        BindingNavigatorCountItem.Text = "of " & CStr(ReportViewer1.LocalReport.GetTotalPages())
 
         ' With zero or one page, no navigation button is enabled.
         If (ReportViewer1.LocalReport.GetTotalPages() = 1 Or ReportViewer1.LocalReport.GetTotalPages() = 0) Then
@@ -69,10 +68,6 @@ Public Class FrmReportDataDoc1
     ' FORM LOAD and Get 1st Page
     Private Sub FrmReportDataDoc1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.ReportViewer1.ShowParameterPrompts = True
-        ' Selecting index 0 raises SelectedIndexChanged, so the viewer starts at page width.
-        If (CmbZoom.Text = Nothing) Then
-            CmbZoom.SelectedIndex = 0
-        End If
 
         ''''' Fill the Dataset from the database. ''''''''''''
         ''''''''' SOCIETE ''''''''''
@@ -98,6 +93,10 @@ Public Class FrmReportDataDoc1
 
         Me.ReportViewer1.ShowParameterPrompts = True
         Me.ReportViewer1.ZoomMode = ZoomMode.Percent
+        ' Selecting index 0 raises SelectedIndexChanged, so the viewer starts at page width.
+        If (CmbZoom.Text = Nothing) Then
+            CmbZoom.SelectedIndex = 0
+        End If
         Dim rvd_date_time As New ReportParameter("Date_Time", Date_Time)
         Dim rvd_page_number As New ReportParameter("Page_Number", "")
         ' str_cod_company is assigned before Company_Name runs, and str_company is read only after
@@ -256,7 +255,7 @@ Public Class FrmReportDataDoc1
 #End Region
 
 #Region "Form SHOWN"
-    Private Sub FrmReportDataDoc1_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub FrmReportDataDoc1_Shown(sender As Object, e As EventArgs) Handles Me.Shown, ReportViewer1.RenderingComplete
         Load_Pages_Count()
         ' The designer sets Opacity to 0, so the form stays invisible until Shown, after the page
         ' count is loaded.
@@ -310,9 +309,9 @@ Public Class FrmReportDataDoc1
     Private Sub Form_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PnlHead.MouseDown, LblTitle.MouseDown, PicIcon.MouseDown
         If e.Button = System.Windows.Forms.MouseButtons.Left Then
             Me.isMouseDown = True
-            ' The click point is stored negated, e.g. a click at (120, 20) with the cursor at
-            ' screen (500, 300) moves the form to (380, 280).
-            Me.mouseOffset = New Point(-e.X, -e.Y)
+            ' The offset is the form's position from the screen cursor, so MouseMove can add it
+            ' straight to the cursor wherever the header, label or icon was pressed.
+            Me.mouseOffset = New Point(Left - MousePosition.X, Top - MousePosition.Y)
         End If
     End Sub
     Private Sub PnlHead_DoubleClick(sender As Object, e As EventArgs) Handles LblTitle.DoubleClick, PnlHead.DoubleClick, PicIcon.DoubleClick

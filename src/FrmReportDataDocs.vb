@@ -29,9 +29,8 @@ Partial Public Class FrmReportDataDocs
     End Sub
     Private Sub Load_Pages_Count()
         Me.BindingNavigatorPositionItem.Text = ReportViewer1.CurrentPage
-        ' This replaces the designer text "of {0}". For example, three pages shows "of {3}" with
-        ' the braces kept.
-        Me.BindingNavigatorCountItem.Text = "of {" & ReportViewer1.LocalReport.GetTotalPages & "}"
+        ' This replaces the designer text "of {0}". For example, three pages shows "of 3".
+        Me.BindingNavigatorCountItem.Text = "of " & ReportViewer1.LocalReport.GetTotalPages
 
         ' With zero or one page, no move is possible, so all four buttons are disabled.
         If ReportViewer1.LocalReport.GetTotalPages = 1 Or ReportViewer1.LocalReport.GetTotalPages = 0 Then
@@ -40,6 +39,10 @@ Partial Public Class FrmReportDataDocs
             Me.BindingNavigatorMovePreviousItem.Enabled = False
             Me.BindingNavigatorMoveNextItem.Enabled = False
         Else
+            Me.BindingNavigatorMoveFirstItem.Enabled = True
+            Me.BindingNavigatorMovePreviousItem.Enabled = True
+            Me.BindingNavigatorMoveLastItem.Enabled = True
+            Me.BindingNavigatorMoveNextItem.Enabled = True
             If ReportViewer1.CurrentPage = 1 Then
                 Me.BindingNavigatorMoveFirstItem.Enabled = False
                 Me.BindingNavigatorMovePreviousItem.Enabled = False
@@ -64,9 +67,6 @@ Partial Public Class FrmReportDataDocs
 
     Private Sub FrmReportDataDocs_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ReportViewer1.ShowParameterPrompts = True
-        If Me.CmbZoom.Text = Nothing Then
-            Me.CmbZoom.SelectedIndex = 0
-        End If
         ' The BindingSource filter stays in effect after Fill, so TblSociete shows only the
         ' company selected in the main menu.
         TblSocieteBindingSource.Filter = "Cod_Soc='" & MainMenuUI.CmbSoc.SelectedValue & "'"
@@ -91,6 +91,9 @@ Partial Public Class FrmReportDataDocs
 
         ReportViewer1.ShowParameterPrompts = True
         ReportViewer1.ZoomMode = ZoomMode.Percent
+        If Me.CmbZoom.Text = Nothing Then
+            Me.CmbZoom.SelectedIndex = 0
+        End If
 
         'Recupération des parametres
         Dim myparameter_Date_Time As New Microsoft.Reporting.WinForms.ReportParameter("Date_Time", Header_DateTime)
@@ -269,7 +272,7 @@ Partial Public Class FrmReportDataDocs
         Load_Pages_Count()
     End Sub
 
-    Private Sub FrmReportDataDocs_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub FrmReportDataDocs_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown, ReportViewer1.RenderingComplete
         Load_Pages_Count()
         ' Form.Opacity is a fraction from 0 to 1, and 100 is treated as fully opaque. The designer
         ' starts the form at 0, so it stays invisible until the page counter is filled.
@@ -323,7 +326,7 @@ Partial Public Class FrmReportDataDocs
     Private Sub Form_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
         If e.Button = Windows.Forms.MouseButtons.Left Then
             isMouseDown = True
-            mouseOffset = New Point(-e.X, -e.Y)
+            mouseOffset = New Point(Left - MousePosition.X, Top - MousePosition.Y)
         End If
     End Sub
     Private Sub PnlHead_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles _

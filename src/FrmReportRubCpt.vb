@@ -31,9 +31,8 @@ Public Class FrmReportRubCpt
     Private Sub Load_Pages_Count()
         '########################################################################################################
         BindingNavigatorPositionItem.Text = ReportViewer1.CurrentPage
-        ' Builds the text with literal braces, so 12 pages reads "of {12}", matching the designer
-        ' placeholder "of {0}".
-        BindingNavigatorCountItem.Text = "of {" & ReportViewer1.LocalReport.GetTotalPages & "}"
+        ' Fills the designer placeholder "of {0}", so 12 pages reads "of 12".
+        BindingNavigatorCountItem.Text = "of " & ReportViewer1.LocalReport.GetTotalPages
         ' With zero or one page there is nowhere to move, so all four navigation buttons are
         ' disabled.
         If ReportViewer1.LocalReport.GetTotalPages = 1 Or ReportViewer1.LocalReport.GetTotalPages = 0 Then
@@ -76,9 +75,6 @@ Public Class FrmReportRubCpt
         '------------------------------------------------------------------------------------------------------------
         '----------------------------------------------------------------------------------------------------------
         Me.ReportViewer1.ShowParameterPrompts = True
-        ' Selecting the first entry raises SelectedIndexChanged, which sets page width zoom. The
-        ' ZoomMode assignment further down then replaces it with Percent.
-        If CmbZoom.Text = Nothing Then CmbZoom.SelectedIndex = 0
         ' The filter sits on the binding source, not the table. The fill below still loads every
         ' company, but the report sees only rows whose Cod_Soc equals the selected company code.
         TblSocieteBindingSource.Filter = "Cod_Soc='" & MainMenuUI.CmbSoc.SelectedValue & "'"
@@ -108,6 +104,9 @@ Public Class FrmReportRubCpt
         '*****************************************************************************************************************************
         Me.ReportViewer1.ShowParameterPrompts = True
         Me.ReportViewer1.ZoomMode = Microsoft.Reporting.WinForms.ZoomMode.Percent
+        ' Selecting the first entry raises SelectedIndexChanged, which sets page width zoom. The
+        ' ZoomMode assignment further down then replaces it with Percent.
+        If CmbZoom.Text = Nothing Then CmbZoom.SelectedIndex = 0
         Dim par8 As New Microsoft.Reporting.WinForms.ReportParameter("Date_Time", zoom)                 'Date_Time
         Dim par9 As New Microsoft.Reporting.WinForms.ReportParameter("Page_Number", "")                 'Page_Number
         ' The company code is assigned before Company_Name runs, and str_company is read only
@@ -275,7 +274,7 @@ Public Class FrmReportRubCpt
         Load_Pages_Count()
     End Sub
     '################################################################################################################ Page Loaded
-    Private Sub FrmReportRubCpt_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub FrmReportRubCpt_Shown(sender As Object, e As EventArgs) Handles Me.Shown, ReportViewer1.RenderingComplete
         '################################################################################################################
         Load_Pages_Count()
         ' The form starts at opacity 0 from the designer so it stays invisible until the page
@@ -337,7 +336,7 @@ Public Class FrmReportRubCpt
     Private Sub Form_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
         If e.Button = Windows.Forms.MouseButtons.Left Then
             isMouseDown = True
-            mouseOffset = New Point(-e.X, -e.Y)
+            mouseOffset = New Point(Left - MousePosition.X, Top - MousePosition.Y)
         End If
     End Sub
     '###################################################################################################################### DoubleClick

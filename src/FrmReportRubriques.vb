@@ -29,8 +29,8 @@ Public Class FrmReportRubriques
 
     Private Sub Load_Pages_Count()
         BindingNavigatorPositionItem.Text = ReportViewer1.CurrentPage
-        ' Concatenation, not String.Format, so the braces stay literal: 3 pages shows "of {3}".
-        BindingNavigatorCountItem.Text = "of {" + CStr(ReportViewer1.LocalReport.GetTotalPages) + "}"
+        ' 3 pages shows "of 3".
+        BindingNavigatorCountItem.Text = "of " + CStr(ReportViewer1.LocalReport.GetTotalPages)
 
         ' Zero or one page disables every navigation button, so the handlers below never move
         ' outside the report.
@@ -73,10 +73,6 @@ Public Class FrmReportRubriques
 
         ReportViewer1.ShowParameterPrompts = True
 
-        If CmbZoom.Text = Nothing Then
-            CmbZoom.SelectedIndex = 0
-        End If
-
         '--Ajout filtre societe
         TblSocieteBindingSource.Filter = "Cod_Soc='" & MainMenuUI.CmbSoc.SelectedValue & "'"
 
@@ -106,6 +102,10 @@ Public Class FrmReportRubriques
         ReportViewer1.ShowParameterPrompts = True
 
         ReportViewer1.ZoomMode = ZoomMode.Percent
+        If CmbZoom.Text = Nothing Then
+            CmbZoom.SelectedIndex = 0
+        End If
+
 
         'instance de classes
         Dim CdateTime As ReportParameter = New ReportParameter("Date_Time", datePrinted)
@@ -258,7 +258,7 @@ Public Class FrmReportRubriques
         Call Load_Pages_Count()
     End Sub
 
-    Private Sub FrmReportRubriques_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub FrmReportRubriques_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown, ReportViewer1.RenderingComplete
         Call Load_Pages_Count()
         ' Opacity runs from 0 to 1, so 100 gives fully opaque. The designer starts the form at 0,
         ' so it becomes visible only after the page count is loaded.
@@ -305,7 +305,7 @@ Public Class FrmReportRubriques
     Private Sub Form_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
         If e.Button = Windows.Forms.MouseButtons.Left Then
             isMouseDown = True
-            mouseOffset = New Point(-e.X, -e.Y)
+            mouseOffset = New Point(Left - MousePosition.X, Top - MousePosition.Y)
         End If
     End Sub
 

@@ -284,7 +284,7 @@ Public Class FrmSaveExercice
         If e.Button = MouseButtons.Left Then
 
             'Get the initial mouse position
-            mouseOffset = New Point(-e.X, -e.Y)
+            mouseOffset = New Point(Left - MousePosition.X, Top - MousePosition.Y)
             isMouseDown = True
         End If
 

@@ -3,12 +3,11 @@ Imports System.Text.RegularExpressions
 
 Public Class MF
 
-    Private Shared pattern As String = "[0-9]{7}[F][A][M][000]"
+    Private Shared pattern As String = "^[0-9]{7}[F][A][M]000$"
 
 
     ''' <summary>
-    ''' The pattern is unanchored and [000] matches a single 0, so any text containing 1234567FAM0
-    ''' passes.
+    ''' The whole text must be seven digits, FAM and 000, as 1234567FAM000.
     ''' </summary>
     Public Shared Function MFAddressCheck(ByVal MFAddress As String) As Boolean
 

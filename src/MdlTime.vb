@@ -7,7 +7,7 @@ Module MdlTime
         Dim Secs, Mins, Hrs As Integer
         Secs = (Time Mod 60)
         Mins = ((Time - Secs) / 60) Mod 60
-        Hrs = (((Time - (Secs + Mins * 60)) / 3600) Mod 60)
+        Hrs = ((Time - (Secs + Mins * 60)) / 3600)
         GetTime = Format(Hrs, "00") & ":" & Format(Mins, "00") & ":" & Format(Secs, "00")
     End Function
 End Module

@@ -18,7 +18,7 @@ Public Class SplashScreenMetroUI
 
         My.Settings.Save()
 
-        Version.Text = String.Format("Version {0}", "{" & My.Application.Info.Version.ToString.Substring(0, 3) & "}")
+        Version.Text = String.Format("Version {0}", "{" & My.Application.Info.Version.ToString(2) & "}")
 
         Copyright.Text = My.Application.Info.Copyright
 
@@ -121,7 +121,11 @@ Public Class SplashScreenMetroUI
             ' Only a process started earlier than this one counts, so the later of two instances
             ' quits; this process never matches itself, since its start time is not earlier than
             ' its own.
-            If allProcesses(Not_MySelf).StartTime < currentProcess.StartTime Then Return True
+            ' Another user's process refuses its start time; it is not this user's instance.
+            Try
+                If allProcesses(Not_MySelf).StartTime < currentProcess.StartTime Then Return True
+            Catch ex As System.ComponentModel.Win32Exception
+            End Try
 
         Next
 

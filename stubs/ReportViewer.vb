@@ -167,10 +167,13 @@ Namespace Global.Microsoft.Reporting.WinForms
             End Set
         End Property
 
+        Public Event RenderingComplete As EventHandler
+
         Public Sub RefreshReport()
             LocalReport.Build()
             _currentPage = If(LocalReport.GetTotalPages() > 0, 1, 0)
             Invalidate()
+            RaiseEvent RenderingComplete(Me, EventArgs.Empty)
         End Sub
 
         Private Sub DrawPage(ByVal g As Graphics, ByVal page As Integer, ByVal size As Single)

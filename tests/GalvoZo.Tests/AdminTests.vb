@@ -21,8 +21,16 @@ Public Class ActivationTests
         about.Show()
         With Global.GalvoZo.My.Application.Info
             Assert.Equal(.Title, about.TxtTitle2.Text)
-            Assert.Equal("Version {" & .Version.ToString().Substring(0, 3) & "} " & .Copyright, about.TxtVersionCopyright.Text)
+            Assert.Equal("Version {" & .Version.ToString(2) & "} " & .Copyright, about.TxtVersionCopyright.Text)
         End With
+        ' Dragged by its title, which is not at the window's corner, the window moves as the cursor.
+        Dim press = Sub(name As String) GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(about.LblTitle, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+        Dim start As Point = about.Location
+        Cursor.Position = about.LblTitle.PointToScreen(New Point(5, 5))
+        press("OnMouseDown")
+        Cursor.Position += New Size(20, 10)
+        press("OnMouseMove")
+        Assert.Equal(start + New Size(20, 10), about.Location)
     End Sub
 End Class
 
@@ -96,9 +104,13 @@ Public Class UpdateTests
             Dim log As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SauveParam.log")
             Try
                 Dim downloader As Global.GalvoZo.FrmDownloaderMetro = Global.GalvoZo.My.Forms.FrmDownloaderMetro
-                downloader.btnStart_Click(Nothing, Nothing)
-                ' Completed saves the parameters first; WinRAR, which follows, is Windows-only.
-                Assert.True(WaitFor(Function() File.Exists(log), 20))
+                ' Completed saves the parameters first; WinRAR, which follows, is Windows-only, and
+                ' its absence is shown.
+                Dim texts As List(Of String) = Modal.Run(Sub()
+                                                             downloader.btnStart_Click(Nothing, Nothing)
+                                                             Assert.True(WaitFor(Function() File.Exists(log), 20))
+                                                         End Sub)
+                Assert.Single(texts)
                 Assert.Equal(content, File.ReadAllBytes(Path.Combine(Folder, "UPDATE-LIASSE.rar")))
                 Assert.Equal(100, downloader.pBarTotalProgress.Value)
                 Assert.StartsWith("Téléchargé 292", downloader.lblTotalProgressDetails.Text)
@@ -151,12 +163,18 @@ Public Class AdminTests
     <Fact>
     Public Sub RepairCompactsTheDatabaseAndKeepsACopy()
         SeedCompanies()
-        Modal.Run(Sub() admin.BtnRepair.PerformClick())
+        Assert.Equal({"Réparation de la base de données terminée"}, Modal.Run(Sub() admin.BtnRepair.PerformClick()))
         Assert.True(File.Exists(Path.Combine(Folder, "DataCopy", "Tax.mdb")))
         Assert.False(File.Exists(Path.Combine(Folder, "Compact_Tax.mdb")))
         Assert.Equal(2L, Sql("SELECT Count(*) FROM TblSociete"))
         ClassCon.str_cod_company = "002"
         ClassCon.Company_Name()
         Assert.Equal("Beta", ClassCon.str_company)
+        ' With a file named DataCopy, the copy can't be made: the failure is shown, not a success.
+        Directory.Delete(Path.Combine(Folder, "DataCopy"), True)
+        File.WriteAllText(Path.Combine(Folder, "DataCopy"), "")
+        Dim texts As List(Of String) = Modal.Run(Sub() admin.BtnRepair.PerformClick())
+        Assert.Single(texts)
+        Assert.NotEqual("Réparation de la base de données terminée", texts(0))
     End Sub
 End Class

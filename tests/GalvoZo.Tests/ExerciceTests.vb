@@ -34,6 +34,8 @@ Public Class ExerciceTests
                                            save.CmdSave.PerformClick()
                                        End Sub)
         Assert.Equal({"Exercice ajouté avec succès"}, texts)
+        ' The box was answered before the timer's tick, which then has no Enter to send.
+        Assert.False(years.Timer1.Enabled)
         Assert.Equal("01/01/2027-31/12/2027-P", Year("2027"))
         Assert.Equal(3, years.TblExerciceDataGridView.Rows.Count)
     End Sub

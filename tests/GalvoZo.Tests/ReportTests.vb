@@ -6,6 +6,7 @@ Public Class ReportTests
     Inherits TestBase
 
     Private ReadOnly menu As Global.GalvoZo.MainMenuUI
+    Private zoom As ZoomMode
 
     Public Sub New()
         SeedCompanies()
@@ -19,12 +20,14 @@ Public Class ReportTests
     End Function
 
     ''' <summary>
-    ''' Runs the click that opens a report modally, and gives the report's lines.
+    ''' Runs the click that opens a report modally, and gives the report's lines; its zoom is kept.
     ''' </summary>
     Private Function Report(ByVal click As Action) As String()
         Dim result() As String = Nothing
         Modal.Run(click, handler:=Sub(f)
-                                      result = Lines(CType(f.Controls.Find("ReportViewer1", True)(0), ReportViewer))
+                                      Dim viewer As ReportViewer = CType(f.Controls.Find("ReportViewer1", True)(0), ReportViewer)
+                                      result = Lines(viewer)
+                                      zoom = viewer.ZoomMode
                                       f.Close()
                                   End Sub)
         Return result
@@ -46,6 +49,8 @@ Public Class ReportTests
         Dim text = Report(Sub() menu.BtnReportData.PerformClick())
         Assert.Contains("str_com :  Exercice 2025, Bilan actif", text)
         Assert.Equal({"001 | 2025 | F1 | F1A | Immobilisations | 1000", "001 | 2025 | F1 | F1B | Stocks | 250"}, text.Skip(text.Length - 2))
+        ' The viewer opens at the page width that its zoom box shows.
+        Assert.Equal(ZoomMode.PageWidth, zoom)
     End Sub
 
     <Fact>
@@ -84,6 +89,13 @@ Public Class ReportTests
         Assert.Equal({"F1A | Terrains | 221 | D", "F1B | Stocks | 31 | D", "F2A | Capital | 101 | C"}, text.Skip(text.Length - 3))
     End Sub
 
+    ''' <summary>
+    ''' The page and the count, then 1 for each enabled move button, 0 for a disabled one.
+    ''' </summary>
+    Private Shared Function Pages(ByVal position As ToolStripItem, ByVal count As ToolStripItem, ParamArray moves() As ToolStripItem) As String
+        Return position.Text & " " & count.Text & " " & String.Join("", moves.Select(Function(b) If(b.Enabled, "1", "0")))
+    End Function
+
     <Fact>
     Public Sub PageButtonsMoveThroughTheReport()
         For i As Integer = 1 To 100
@@ -91,17 +103,31 @@ Public Class ReportTests
         Next
         Dim report As Global.GalvoZo.FrmReportBalance = Global.GalvoZo.My.Forms.FrmReportBalance
         report.Show()
-        Dim state = Function() report.BindingNavigatorPositionItem.Text & " " & report.BindingNavigatorCountItem.Text & " " &
-                               String.Join("", {report.BindingNavigatorMoveFirstItem, report.BindingNavigatorMovePreviousItem, report.BindingNavigatorMoveNextItem, report.BindingNavigatorMoveLastItem}.Select(Function(b) If(b.Enabled, "1", "0")))
-        Assert.Equal("1 of {3} 0011", state())
+        Dim state = Function() Pages(report.BindingNavigatorPositionItem, report.BindingNavigatorCountItem, report.BindingNavigatorMoveFirstItem, report.BindingNavigatorMovePreviousItem, report.BindingNavigatorMoveNextItem, report.BindingNavigatorMoveLastItem)
+        Assert.Equal("1 of 3 0011", state())
         report.BindingNavigatorMoveNextItem.PerformClick()
-        Assert.Equal("2 of {3} 1111", state())
+        Assert.Equal("2 of 3 1111", state())
         report.BindingNavigatorMoveLastItem.PerformClick()
-        Assert.Equal("3 of {3} 1100", state())
+        Assert.Equal("3 of 3 1100", state())
         report.BindingNavigatorMovePreviousItem.PerformClick()
         Assert.Equal(2, report.ReportViewer1.CurrentPage)
         report.BindingNavigatorMoveFirstItem.PerformClick()
-        Assert.Equal("1 of {3} 0011", state())
+        Assert.Equal("1 of 3 0011", state())
+        ' The other documents' report, from its last page back to the middle one.
+        For i As Integer = 1 To 100
+            Sql("INSERT INTO TblData VALUES ('001', '2025', 'F2', 'F2A', ?)", i)
+        Next
+        menu.CmbEx.SelectedIndex = 0
+        menu.CmbDoc.SelectedIndex = 1
+        Dim middle As String = Nothing
+        Modal.Run(Sub() menu.BtnReportData.PerformClick(), handler:=Sub(f)
+                                                                        Dim docs As Global.GalvoZo.FrmReportDataDocs = CType(f, Global.GalvoZo.FrmReportDataDocs)
+                                                                        docs.BindingNavigatorMoveLastItem.PerformClick()
+                                                                        docs.BindingNavigatorMovePreviousItem.PerformClick()
+                                                                        middle = Pages(docs.BindingNavigatorPositionItem, docs.BindingNavigatorCountItem, docs.BindingNavigatorMoveFirstItem, docs.BindingNavigatorMovePreviousItem, docs.BindingNavigatorMoveNextItem, docs.BindingNavigatorMoveLastItem)
+                                                                        f.Close()
+                                                                    End Sub)
+        Assert.Equal("2 of 3 1111", middle)
     End Sub
 
     <Fact>
