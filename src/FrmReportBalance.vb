@@ -18,8 +18,14 @@ Public Class FrmReportBalance
         Try
             ' Every child control is rebuilt from scratch. Exceptions are swallowed, so callers
             ' get no sign of failure.
+            ' The removed controls are disposed, and the new ones get the drag handlers of New.
+            Dim removed As Control() = Controls.Cast(Of Control)().ToArray()
             Me.Controls.Clear()
+            For Each c As Control In removed : c.Dispose() : Next
             InitializeComponent()                    ' Load child components.
+            AddHandler PnlHead.MouseDown, AddressOf Form_MouseDown
+            AddHandler LblTitle.MouseDown, AddressOf Form_MouseDown
+            AddHandler PicIcon.MouseDown, AddressOf Form_MouseDown
             Me.WindowState = FormWindowState.Maximized
         Catch ex As Exception
 
@@ -132,9 +138,9 @@ Public Class FrmReportBalance
             Dim bytes As Byte()
             bytes = Me.ReportViewer1.LocalReport.Render("PDF", Nothing, Destination, extension, fileNameExtension, streamids, warnings)
             ' FileMode.Create overwrites a file that already exists at the chosen path.
-            Dim fs As New FileStream(sFD.FileName, FileMode.Create)
-            fs.Write(bytes, 0, bytes.Length)
-            fs.Close()
+            Using fs As New FileStream(sFD.FileName, FileMode.Create)
+                fs.Write(bytes, 0, bytes.Length)
+            End Using
         End If
     End Sub
     Private Sub CmdEXCEL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdEXCEL.Click
@@ -148,9 +154,9 @@ Public Class FrmReportBalance
             Dim extension As String = " Nothing"
             ' The "Excel" format renders the older .xls workbook, matching the filter above.
             bytes = Me.ReportViewer1.LocalReport.Render("Excel", Nothing, Destination, extension, ".xls", Nothing, Nothing)
-            Dim fs As System.IO.FileStream = System.IO.File.Create(sFD.FileName)
-            fs.Write(bytes, 0, bytes.Length)
-            fs.Close()
+            Using fs As System.IO.FileStream = System.IO.File.Create(sFD.FileName)
+                fs.Write(bytes, 0, bytes.Length)
+            End Using
         End If
     End Sub
     Private Sub CmbZoom_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbZoom.SelectedIndexChanged

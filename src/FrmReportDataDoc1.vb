@@ -12,7 +12,10 @@ Public Class FrmReportDataDoc1
         Try
             ' Clearing first stops InitializeComponent from adding a second set of controls beside
             ' the old ones.
+            ' The removed controls are disposed.
+            Dim removed As Control() = Controls.Cast(Of Control)().ToArray()
             Me.Controls.Clear()
+            For Each c As Control In removed : c.Dispose() : Next
             InitializeComponent()
             Me.WindowState = FormWindowState.Maximized
         Catch ex As Exception
@@ -159,12 +162,12 @@ Public Class FrmReportDataDoc1
 
             Dim bytes As Byte() = ReportViewer1.LocalReport.Render( _
             "PDF", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
-            Dim stream As System.IO.FileStream = New System.IO.FileStream( _
+            Using stream As System.IO.FileStream = New System.IO.FileStream( _
             objSFD.FileName, _
             IO.FileMode.Create)
 
-            stream.Write(bytes, 0, bytes.Length)
-            stream.Close()
+                stream.Write(bytes, 0, bytes.Length)
+            End Using
         End If
     End Sub
 
@@ -179,9 +182,9 @@ Public Class FrmReportDataDoc1
 
             Dim bytes As Byte() = ReportViewer1.LocalReport.Render( _
             "Excel", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
-            Dim stream As System.IO.FileStream = File.Create(objSFD.FileName)
-            stream.Write(bytes, 0, bytes.Length)
-            stream.Close()
+            Using stream As System.IO.FileStream = File.Create(objSFD.FileName)
+                stream.Write(bytes, 0, bytes.Length)
+            End Using
         End If
     End Sub
 #End Region

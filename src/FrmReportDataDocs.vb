@@ -18,9 +18,15 @@ Partial Public Class FrmReportDataDocs
 
             ' Clearing Controls and calling InitializeComponent again replaces every designer
             ' control, including the report viewer. Handlers declared with Handles attach to the
-            ' new WithEvents fields, but the AddHandler calls in New are not repeated here.
+            ' new WithEvents fields, and the AddHandler calls of New are repeated here. The removed
+            ' controls are disposed.
+            Dim removed As Control() = Controls.Cast(Of Control)().ToArray()
             Controls.Clear()
+            For Each c As Control In removed : c.Dispose() : Next
             InitializeComponent()
+            AddHandler PnlHead.MouseDown, AddressOf Form_MouseDown
+            AddHandler LblTitle.MouseDown, AddressOf Form_MouseDown
+            AddHandler PicIcon.MouseDown, AddressOf Form_MouseDown
             Me.WindowState = FormWindowState.Maximized
 
         Catch ex As Exception
@@ -179,8 +185,11 @@ Partial Public Class FrmReportDataDocs
             ' FileMode.Create overwrites an existing file. The file is opened only after Render
             ' returns, so a render that throws leaves no file behind.
             strm = New FileStream(sfd.FileName, FileMode.Create)
-            strm.Write(exportPdf, 0, exportPdf.Length)
-            strm.Close()
+            Try
+                strm.Write(exportPdf, 0, exportPdf.Length)
+            Finally
+                strm.Close()
+            End Try
 
         End If
 
@@ -200,10 +209,10 @@ Partial Public Class FrmReportDataDocs
             ' "Excel" produces the binary .xls workbook format, which matches the filter.
             Dim bytes As Byte() = ReportViewer1.LocalReport.Render("Excel", Nothing, mimeT, ext, enc, Nothing, Nothing)
 
-            Dim fs As FileStream = File.Create(sfd.FileName)
+            Using fs As FileStream = File.Create(sfd.FileName)
 
-            fs.Write(bytes, 0, bytes.Length)
-            fs.Close()
+                fs.Write(bytes, 0, bytes.Length)
+            End Using
 
         End If
 

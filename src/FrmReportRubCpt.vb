@@ -21,8 +21,14 @@ Public Class FrmReportRubCpt
         Try
             ' Rebuilds every control and data component from the designer. Anything configured in
             ' Load must be applied again afterwards, and errors here are ignored.
+            ' The removed controls are disposed, and the new ones get the drag handlers of New.
+            Dim removed As Control() = Controls.Cast(Of Control)().ToArray()
             Me.Controls.Clear()
+            For Each c As Control In removed : c.Dispose() : Next
             Me.InitializeComponent()
+            AddHandler PnlHead.MouseDown, AddressOf Form_MouseDown
+            AddHandler LblTitle.MouseDown, AddressOf Form_MouseDown
+            AddHandler PicIcon.MouseDown, AddressOf Form_MouseDown
             Me.WindowState = FormWindowState.Maximized
         Catch ex As Exception
         End Try
@@ -182,9 +188,9 @@ Public Class FrmReportRubCpt
             ' warnings are output arguments filled by the call.
             bytes = Me.ReportViewer1.LocalReport.Render("PDF", Nothing, mimeType, encoding, extension, streams, warnings)
             ' FileMode.Create overwrites a file that already exists at the chosen path.
-            Dim fs As New FileStream(saveDialog.FileName, FileMode.Create)
-            fs.Write(bytes, 0, bytes.Length)
-            fs.Close()
+            Using fs As New FileStream(saveDialog.FileName, FileMode.Create)
+                fs.Write(bytes, 0, bytes.Length)
+            End Using
         End If
     End Sub
     '################################################################################################################# Export EXCEL
@@ -203,9 +209,9 @@ Public Class FrmReportRubCpt
             Dim streams As String() = Nothing
             Dim warnings As Microsoft.Reporting.WinForms.Warning() = Nothing
             bytes = Me.ReportViewer1.LocalReport.Render("Excel", Nothing, mimeType, encoding, extension, streams, warnings)
-            Dim fs As FileStream = File.Create(saveDialog.FileName)
-            fs.Write(bytes, 0, bytes.Length)
-            fs.Close()
+            Using fs As FileStream = File.Create(saveDialog.FileName)
+                fs.Write(bytes, 0, bytes.Length)
+            End Using
         End If
     End Sub
     '############################################################################################################################## Zoom Selected Index Changed

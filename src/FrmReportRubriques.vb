@@ -15,13 +15,19 @@ Public Class FrmReportRubriques
     End Sub
 
     ''' <summary>
-    ''' Rebuilds every control. Handles clauses rewire themselves, but the AddHandler calls in New
-    ''' are not repeated. Exceptions are ignored.
+    ''' Rebuilds every control. Handles clauses rewire themselves, and the AddHandler calls of New
+    ''' are repeated. Exceptions are ignored.
     ''' </summary>
     Sub Reload_Components()
         Try
+            ' The removed controls are disposed.
+            Dim removed As Control() = Controls.Cast(Of Control)().ToArray()
             Controls.Clear()
+            For Each c As Control In removed : c.Dispose() : Next
             InitializeComponent()
+            AddHandler PnlHead.MouseDown, AddressOf Form_MouseDown
+            AddHandler LblTitle.MouseDown, AddressOf Form_MouseDown
+            AddHandler PicIcon.MouseDown, AddressOf Form_MouseDown
             Me.WindowState = FormWindowState.Maximized
         Catch ex As Exception
         End Try
@@ -182,9 +188,9 @@ Public Class FrmReportRubriques
 
             ' FileMode.Create overwrites an existing file; CreatePrompt has already asked before
             ' creating a new one.
-            Dim Stream As New FileStream(sfd.FileName, FileMode.Create)
-            Stream.Write(Bytes, 0, Bytes.Length)
-            Stream.Close()
+            Using Stream As New FileStream(sfd.FileName, FileMode.Create)
+                Stream.Write(Bytes, 0, Bytes.Length)
+            End Using
         End If
     End Sub
 
@@ -205,10 +211,10 @@ Public Class FrmReportRubriques
             ' parameter. The "Excel" renderer writes the binary .xls format.
             bytes = Me.ReportViewer1.LocalReport.Render("Excel", Nothing, deviceInfo, mimeType, ".xls", _
             Nothing, Nothing)
-            Dim fs As System.IO.FileStream = System.IO.File.Create(sfd.FileName)
+            Using fs As System.IO.FileStream = System.IO.File.Create(sfd.FileName)
 
-            fs.Write(bytes, 0, bytes.Length)
-            fs.Close()
+                fs.Write(bytes, 0, bytes.Length)
+            End Using
 
         End If
 
