@@ -110,8 +110,8 @@ Public Class FrmReportRubCpt
         '*****************************************************************************************************************************
         Me.ReportViewer1.ShowParameterPrompts = True
         Me.ReportViewer1.ZoomMode = Microsoft.Reporting.WinForms.ZoomMode.Percent
-        ' Selecting the first entry raises SelectedIndexChanged, which sets page width zoom. The
-        ' ZoomMode assignment further down then replaces it with Percent.
+        ' Selecting the first entry raises SelectedIndexChanged, which sets page width zoom in place
+        ' of the Percent mode set just above.
         If CmbZoom.Text = Nothing Then CmbZoom.SelectedIndex = 0
         Dim par8 As New Microsoft.Reporting.WinForms.ReportParameter("Date_Time", zoom)                 'Date_Time
         Dim par9 As New Microsoft.Reporting.WinForms.ReportParameter("Page_Number", "")                 'Page_Number
