@@ -117,7 +117,7 @@ Partial Public Class FrmSaveCompany
         Me.Close()
     End Sub
 
-    Private Sub FrmSaveCompanyMetro_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub FrmSaveCompany_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Resets the error and marker state so that the instance starts clean if it is shown
         ' again.
         Me.ErrorProvider1.Clear()
@@ -138,7 +138,7 @@ Partial Public Class FrmSaveCompany
         End If
     End Sub
 
-    Private Sub FrmSaveCompanyMetro_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
+    Private Sub FrmSaveCompany_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
         ' The code box is disabled in the designer, so the first editable field gets focus.
         Me.Lib_SocTextBox.Focus()
     End Sub
@@ -153,7 +153,7 @@ Partial Public Class FrmSaveCompany
         End Try
     End Sub
 
-    Private Sub FrmSaveCompanyMetro_Load(sender As Object, e As System.EventArgs) Handles Me.Load
+    Private Sub FrmSaveCompany_Load(sender As Object, e As System.EventArgs) Handles Me.Load
     End Sub
 
     Private Sub CmbTypeId_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles CmbTypeId.SelectedIndexChanged
