@@ -6,7 +6,7 @@ Imports System.ComponentModel
 
 Partial Class FrmCheckUpdatesMetro
     Inherits System.Windows.Forms.Form
-    Dim j As Integer
+    Dim blinkPhase As Integer
     Dim isMouseDown As Boolean = False
     Dim mouseOffset As Point
 
@@ -168,12 +168,12 @@ Partial Class FrmCheckUpdatesMetro
     End Sub
 
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
-        ' j switches between 0 and 1, so each 400 ms tick swaps the button colour.
-        If j = 0 Then
+        ' blinkPhase switches between 0 and 1, so each 400 ms tick swaps the button colour.
+        If blinkPhase = 0 Then
             BtnUpdate.BackColor = Color.LightGreen
-            j = 1
+            blinkPhase = 1
         Else
-            j = 0
+            blinkPhase = 0
             BtnUpdate.BackColor = Color.LightCoral
         End If
 

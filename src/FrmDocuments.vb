@@ -9,7 +9,7 @@ Public Class FrmDocuments
 
     End Sub
 
-    Private Sub FrmAgency_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub FrmDocuments_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         TblDocumentDataGridView.ColumnHeadersDefaultCellStyle.Font = New Font("Century Gothic", 9.75, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         Load_Data()

@@ -22,7 +22,7 @@ Public Class FrmExercices
         End If
         MainMenuUI.CmdRefresh_Click(Nothing, Nothing)
     End Sub
-    Private Sub FrmAgency_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub FrmExercices_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Load_Data()
     End Sub
     Private Sub Load_Data()
@@ -164,9 +164,7 @@ Public Class FrmExercices
         Try
             Dim Existance As Boolean
             If MessageBox.Show(Me, "Êtes-vous sûr que vous voulez supprimer l'exercice ?", "Exercices", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-                Dim Exercice As String
                 Dim LigneNumero As Integer
-                Exercice = CStr(Me.TblExerciceDataGridView.SelectedCells(1).Value)
 
                 With ClassCon.mycommand
                     .Connection = ClassCon.sqlcon

@@ -76,8 +76,7 @@ Public Class FrmReportRubCpt
     '###################################################################################################################### Loaded
     Private Sub FrmReportRubCpt_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         '##################################################################################################"
-        Dim zoom As String
-        Dim str_TitleMethod As String
+        Dim datePrinted As String
         '------------------------------------------------------------------------------------------------------------
         '----------------------------------------------------------------------------------------------------------
         Me.ReportViewer1.ShowParameterPrompts = True
@@ -88,10 +87,8 @@ Public Class FrmReportRubCpt
         ' of appending to them.
         TblSocieteTableAdapter.Fill(TaxDataSet.TblSociete)
         TblRubCptTableAdapter.Fill(TaxDataSet.TblRubCpt)
-        ' Despite its name, this variable holds the print timestamp sent as Date_Time, formatted
-        ' as "Edité le : <long date> à <short time>".
-        zoom = "Edité le : " & Today.ToLongDateString & " à " & TimeOfDay.ToShortTimeString
-        str_TitleMethod = Nothing
+        ' The print timestamp sent as Date_Time, formatted as "Edité le : <long date> à <short time>".
+        datePrinted = "Edité le : " & Today.ToLongDateString & " à " & TimeOfDay.ToShortTimeString
         Dim str_Usr As String = MainMenuUI.CmbSoc.Text
         '*****************************************************************************************************************************
 
@@ -113,16 +110,16 @@ Public Class FrmReportRubCpt
         ' Selecting the first entry raises SelectedIndexChanged, which sets page width zoom in place
         ' of the Percent mode set just above.
         If CmbZoom.Text = Nothing Then CmbZoom.SelectedIndex = 0
-        Dim par8 As New Microsoft.Reporting.WinForms.ReportParameter("Date_Time", zoom)                 'Date_Time
-        Dim par9 As New Microsoft.Reporting.WinForms.ReportParameter("Page_Number", "")                 'Page_Number
+        Dim parDate_Time As New Microsoft.Reporting.WinForms.ReportParameter("Date_Time", datePrinted)                 'Date_Time
+        Dim parPage_Number As New Microsoft.Reporting.WinForms.ReportParameter("Page_Number", "")                 'Page_Number
         ' The company code is assigned before Company_Name runs, and str_company is read only
         ' after it.
         ClassCon.str_cod_company = MainMenuUI.CmbSoc.SelectedValue
         ClassCon.Company_Name()
-        Dim par5 As New Microsoft.Reporting.WinForms.ReportParameter("str_company", ClassCon.str_company)          'Company_Name
-        Dim par13 As New Microsoft.Reporting.WinForms.ReportParameter("str_user", str_Usr)                         'User
+        Dim parCompany As New Microsoft.Reporting.WinForms.ReportParameter("str_company", ClassCon.str_company)          'Company_Name
+        Dim parUser As New Microsoft.Reporting.WinForms.ReportParameter("str_user", str_Usr)                         'User
         ' The logo is looked up as logo.jpg in the application base directory.
-        Dim par14 As New Microsoft.Reporting.WinForms.ReportParameter("str_img", System.AppDomain.CurrentDomain.BaseDirectory & "logo.jpg")                        'Image_link
+        Dim parImage As New Microsoft.Reporting.WinForms.ReportParameter("str_img", System.AppDomain.CurrentDomain.BaseDirectory & "logo.jpg")                        'Image_link
         Dim doc_name As String = ""
         ' The report shows the selected document name, or "Tous les documents" when the filter
         ' above was skipped.
@@ -131,13 +128,13 @@ Public Class FrmReportRubCpt
         Else
             doc_name = "Tous les documents"
         End If
-        Dim par17 As New Microsoft.Reporting.WinForms.ReportParameter("str_com", doc_name)          'Document
+        Dim parDocument As New Microsoft.Reporting.WinForms.ReportParameter("str_com", doc_name)          'Document
         ' External images are off by default in a local report. Without this, the logo file path
         ' given in str_img is not loaded.
         ReportViewer1.LocalReport.EnableExternalImages = True
         ' Every name passed here must be a parameter declared in RptRubCpt.rdlc, or SetParameters
         ' throws.
-        ReportViewer1.LocalReport.SetParameters(New Microsoft.Reporting.WinForms.ReportParameter() {par8, par9, par5, par13, par14, par17})
+        ReportViewer1.LocalReport.SetParameters(New Microsoft.Reporting.WinForms.ReportParameter() {parDate_Time, parPage_Number, parCompany, parUser, parImage, parDocument})
         Me.ReportViewer1.RefreshReport()
     End Sub
     '############################################################################################################## Key Down

@@ -116,14 +116,14 @@ Public Class SplashScreenMetroUI
         ' One match is this process alone.
         If allProcesses.Length = 1 Then Return False
 
-        For Not_MySelf As Integer = 0 To allProcesses.Length - 1
+        For index As Integer = 0 To allProcesses.Length - 1
 
             ' Only a process started earlier than this one counts, so the later of two instances
             ' quits; this process never matches itself, since its start time is not earlier than
             ' its own.
             ' Another user's process refuses its start time; it is not this user's instance.
             Try
-                If allProcesses(Not_MySelf).StartTime < currentProcess.StartTime Then Return True
+                If allProcesses(index).StartTime < currentProcess.StartTime Then Return True
             Catch ex As System.ComponentModel.Win32Exception
             End Try
 
