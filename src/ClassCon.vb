@@ -24,7 +24,7 @@ Public Class ClassCon
     ''' them with Or to fade a window out.
     ''' </summary>
     Public Shared winHide As Integer = &H10000
-    Public Shared winBlend As Integer = &H80000
+    Public Shared winBlend As Integer = AW_BLEND
     Public Shared intInc As Integer = 0
     Public Shared p As New Process()
 
