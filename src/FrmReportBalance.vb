@@ -73,7 +73,6 @@ Public Class FrmReportBalance
         TblSocieteTableAdapter.Fill(Me.TaxDataSet.TblSociete)
         Me.TblBalanceTableAdapter.Fill(Me.TaxDataSet.TblBalance)
         Dim DateStr = "Edité le : " & Today.ToLongDateString & " à " & TimeOfDay.ToShortTimeString
-        Dim SortL As String = Nothing
         Dim str_user As String = MainMenuUI.CmbSoc.Text
         Me.TaxDataSet.TblBalance.DefaultView.Sort = "Num_Cpt" & " " & "ASC"
         '  setting sorting order (ascending or descending)

@@ -82,7 +82,6 @@ Public Class FrmReportDataDoc1
 
         ''''''' Report Viewer Parameters ''''''''''
         Dim Date_Time As String = "Edité le : " & DateAndTime.Today.ToLongDateString & " à " & TimeOfDay.ToShortTimeString
-        Dim Page_Number As String = Nothing
         Dim str_user As String = MainMenuUI.CmbSoc.Text
 
         ' Only rows for the selected company, the exercise in ClassCon.strEx and the document in
@@ -113,13 +112,13 @@ Public Class FrmReportDataDoc1
         ' Drops the leading company label, e.g. with CmbSoc.Text "ABC", "Société ABC, Rue 1"
         ' becomes " Rue 1", leading space kept.
         str_com = MainMenuUI.strInfos.Replace("Société " & MainMenuUI.CmbSoc.Text & ",", "")
-        Dim rvd_company As New ReportParameter("str_com", str_com)
+        Dim rvd_infos As New ReportParameter("str_com", str_com)
         ' Needed because str_img is a file path (logo.jpg beside the executable), not an embedded
         ' image.
         Me.ReportViewer1.LocalReport.EnableExternalImages = True
         ' Each name here must exist as a parameter in the embedded report RptDataDoc1.rdlc, or
         ' SetParameters fails.
-        Me.ReportViewer1.LocalReport.SetParameters(New ReportParameter() {rvd_date_time, rvd_page_number, rvd_company_name, rvd_user_name, str_img, rvd_company})
+        Me.ReportViewer1.LocalReport.SetParameters(New ReportParameter() {rvd_date_time, rvd_page_number, rvd_company_name, rvd_user_name, str_img, rvd_infos})
         Me.ReportViewer1.RefreshReport()
     End Sub
 #End Region

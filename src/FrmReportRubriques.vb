@@ -90,8 +90,6 @@ Public Class FrmReportRubriques
         'formate nom et prenom de l'utilisateur en cours et date du jour
         Dim datePrinted As String = "Edité le : " & Date.Today.ToLongDateString & " à " & TimeOfDay.ToShortTimeString
 
-        Dim strPage As String = Nothing
-
         ' The user parameter carries the selected company's display text.
         Dim str_User As String = MainMenuUI.CmbSoc.Text
 
